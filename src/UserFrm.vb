@@ -9,7 +9,7 @@ Public Class UserFrm
     Private Sub UserFrm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         UserTable1.Dispose()
         IdleTimer.Dispose()
-        Me.UserDGV.DataSource = ""
+        Me.UserDGV.DataSource = Nothing
     End Sub
     Private Sub UserFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim iPointerL As Integer

@@ -1,0 +1,164 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test on one UI thread in a scratch folder with a fresh Data.mdb, and answers the
+''' program's message and input boxes: the next queued answer, else OK.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Private Shared ReadOnly Work As New BlockingCollection(Of Action)
+    Private Shared UiThread As Thread
+    Private Shared WithEvents Ticker As System.Windows.Forms.Timer
+    Private Shared ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private Shared Answered As Form
+    Private Shared IdleTicks As Integer
+
+    ''' <summary>Texts of the message and input boxes shown, in order.</summary>
+    Protected Shared ReadOnly Shown As New List(Of String)
+
+    Friend Shared ReadOnly Property Forms As CalteMex.My.MyProject.MyForms
+        Get
+            Return CalteMex.My.MyProject.Forms
+        End Get
+    End Property
+
+    Protected Sub Run(ByVal body As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      For Each item As Action In Work.GetConsumingEnumerable()
+                                          item()
+                                      Next
+                                  End Sub) With {.IsBackground = True}
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim
+            Work.Add(Sub()
+                         Try
+                             Start()
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             Finish()
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    Private Shared Sub Start()
+        Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "caltemex-" & Guid.NewGuid().ToString("N"))).FullName
+        Execute(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data.sql")))
+        For Each field As FieldInfo In GetType(CommonData).GetFields()
+            field.SetValue(Nothing, If(field.FieldType.IsArray, New Boolean(20) {}, If(field.FieldType.IsValueType, Activator.CreateInstance(field.FieldType), Nothing)))
+        Next
+        Shown.Clear()
+        Steps.Clear()
+        Ticker = New System.Windows.Forms.Timer With {.Interval = 50}
+        Ticker.Start()
+    End Sub
+
+    Private Shared Sub Finish()
+        Ticker.Dispose()
+        For Each form As PropertyInfo In GetType(CalteMex.My.MyProject.MyForms).GetProperties()
+            form.SetValue(Forms, Nothing)
+        Next
+        For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            form.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>Queues the answers to the next message or input boxes: a button's text, or the text to type.</summary>
+    Protected Shared Sub Answer(ByVal ParamArray answers() As String)
+        For Each text As String In answers
+            Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(Nothing, Sub(box) Press(box, text)))
+        Next
+    End Sub
+
+    ''' <summary>Queues a step to run in the modal form T, as a user acts on it, once T is on top.</summary>
+    Protected Shared Sub InForm(Of T As Form)(ByVal action As Action(Of T))
+        Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(form) action(DirectCast(form, T))))
+    End Sub
+
+    Private Shared Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
+        Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
+        If top Is Nothing OrElse top Is Answered Then Return
+        Dim isBox As Boolean = top.GetType().Assembly IsNot GetType(CommonData).Assembly
+        If Steps.Count > 0 AndAlso Steps.Peek().Key Is If(isBox, Nothing, top.GetType()) Then
+            IdleTicks = 0
+            If isBox Then Answered = top
+            Dim action As Action(Of Form) = Steps.Dequeue().Value
+            top.BeginInvoke(Sub() action(top))
+        ElseIf isBox Then
+            Answered = top
+            top.BeginInvoke(Sub() Press(top, "OK"))
+        Else
+            IdleTicks += 1
+            If IdleTicks > 400 Then
+                Shown.Add("Unhandled " & top.Name)
+                top.Close()
+            End If
+        End If
+    End Sub
+
+    Private Shared Sub Press(ByVal box As Form, ByVal text As String)
+        Dim message As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Shown.Add(If(message Is Nothing, box.Text, CStr(message.GetValue(box))))
+        Dim entry As TextBox = Controls(box).OfType(Of TextBox).FirstOrDefault()
+        If entry IsNot Nothing Then entry.Text = text
+        Dim button As Button = Controls(box).OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = If(entry Is Nothing, text, "OK"))
+        If button IsNot Nothing Then button.PerformClick() Else box.Close()
+    End Sub
+
+    Protected Shared Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Controls(c)))
+    End Function
+
+    ''' <summary>Lets the program's events run until condition holds or seconds pass.</summary>
+    Protected Shared Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do Until condition() OrElse Now > until
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+        Return condition()
+    End Function
+
+    Protected Shared Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Using connection As New SqliteConnection("Data Source=Data.mdb"), command As New SqliteCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            connection.Open()
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
+    Protected Shared Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        Scalar(sql, values)
+    End Sub
+
+    Protected Shared Function Events(ByVal name As String) As Long
+        Return Scalar("SELECT COUNT(*) FROM EventsTrail WHERE EventName = @p0", name)
+    End Function
+
+    Protected Shared Sub AddUser(ByVal name As String, ByVal password As String, ByVal operatorRole As Boolean, ByVal reviewerRole As Boolean, ByVal adminRole As Boolean)
+        Execute("INSERT INTO UserInfo (UsrName, UsrPassword, UsrOperator, UsrReviewer, UsrAdmin, UsrFailedlAtempts, UsrPasswordChange, UserFullName, UserLocation, UserHint, UserAnswer, UserChangePassword, UserPasswordExpiry, UserMinimumChar, UserLogoutTime) VALUES (@p0, @p1, @p2, @p3, @p4, '0', @p5, @p0, 'Lab 2', 'Pet?', 'cat', 0, '90', '8', '15')", name, password, operatorRole, reviewerRole, adminRole, Now)
+    End Sub
+
+    ''' <summary>Types name and password into the splash's login and presses Login.</summary>
+    Protected Shared Sub Login(ByVal name As String, ByVal password As String)
+        Forms.PolariSplash.Show()
+        Forms.PolariSplash.UsernameEntry.Text = name
+        Forms.PolariSplash.PasswordEntry.Text = password
+        Forms.PolariSplash.LoginBtn.PerformClick()
+    End Sub
+End Class
