@@ -12,6 +12,11 @@ Partial Public Class Measurements
     ''' </summary>
     Private Sub SerialPollTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SerialPollTimer.Tick
 
+        ' Mono never raises DataReceived, so the bytes waiting on the port are handed on here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SDev.IsOpen AndAlso SDev.BytesToRead > 0 Then
+            SDev_DataReceived(SDev, Nothing)
+        End If
+
         If RawDataReceived = True Then
             RawDataReceived = False
 

@@ -573,4 +573,62 @@ Partial Public Class Measurements
         'AUDIT TRAIL
         EventsTrailTableAdapter1.Insert(CommonData.OperatorName, "Measurement report printed", Now, "")
     End Sub
+
+    Private Sub DataDGV_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataDGV.MouseClick
+        'RESET LOGOFF TIME
+        IdleTimer.Enabled = False
+        IdleTimer.Interval = CommonData.iLogOffTime * 60000
+        IdleTimer.Enabled = True
+
+        If MeasurementCM.Visible Then
+            MeasurementCM.Close()
+        End If
+    End Sub
+
+    Private Sub Logout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Logout.Click
+        'RESET LOGOFF TIME
+        IdleTimer.Enabled = False
+        IdleTimer.Interval = CommonData.iLogOffTime * 60000
+        IdleTimer.Enabled = True
+
+        CommonData.LogoutChild = True
+        CommonData.AutoLogoutChild = False
+        Me.Close()
+    End Sub
+
+    Private Sub StartBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartBtn.Click
+        'RESET LOGOFF TIME
+        IdleTimer.Enabled = False
+        IdleTimer.Interval = CommonData.iLogOffTime * 60000
+        IdleTimer.Enabled = True
+
+        InitComm(True)
+    End Sub
+
+    Private Sub SelScaleBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelScaleBtn.Click
+        'RESET LOGOFF TIME
+        IdleTimer.Enabled = False
+        IdleTimer.Interval = CommonData.iLogOffTime * 60000
+        IdleTimer.Enabled = True
+
+        If SDev.IsOpen Then SDev.WriteLine("SCALE")
+    End Sub
+
+    Private Sub ZeroBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZeroBtn.Click
+        'RESET LOGOFF TIME
+        IdleTimer.Enabled = False
+        IdleTimer.Interval = CommonData.iLogOffTime * 60000
+        IdleTimer.Enabled = True
+
+        If SDev.IsOpen Then SDev.WriteLine("ZERO")
+    End Sub
+
+    Private Sub MeasureBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MeasureBtn.Click
+        'RESET LOGOFF TIME
+        IdleTimer.Enabled = False
+        IdleTimer.Interval = CommonData.iLogOffTime * 60000
+        IdleTimer.Enabled = True
+
+        If SDev.IsOpen Then SDev.WriteLine("MEASURE")
+    End Sub
 End Class

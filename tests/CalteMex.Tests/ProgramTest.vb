@@ -16,6 +16,7 @@ Public MustInherit Class ProgramTest
     Private Shared ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
     Private Shared Answered As Form
     Private Shared IdleTicks As Integer
+    Private Shared StepFailure As Exception
 
     ''' <summary>Texts of the message and input boxes shown, in order.</summary>
     Protected Shared ReadOnly Shown As New List(Of String)
@@ -51,6 +52,7 @@ Public MustInherit Class ProgramTest
                      End Sub)
             done.Wait()
         End Using
+        If failure Is Nothing Then failure = StepFailure
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -62,6 +64,7 @@ Public MustInherit Class ProgramTest
         Next
         Shown.Clear()
         Steps.Clear()
+        StepFailure = Nothing
         Ticker = New System.Windows.Forms.Timer With {.Interval = 50}
         Ticker.Start()
     End Sub
@@ -96,7 +99,14 @@ Public MustInherit Class ProgramTest
             IdleTicks = 0
             If isBox Then Answered = top
             Dim action As Action(Of Form) = Steps.Dequeue().Value
-            top.BeginInvoke(Sub() action(top))
+            top.BeginInvoke(Sub()
+                                Try
+                                    action(top)
+                                Catch ex As Exception
+                                    If StepFailure Is Nothing Then StepFailure = ex
+                                    top.Close()
+                                End Try
+                            End Sub)
         ElseIf isBox Then
             Answered = top
             top.BeginInvoke(Sub() Press(top, "OK"))
@@ -149,6 +159,36 @@ Public MustInherit Class ProgramTest
     Protected Shared Function Events(ByVal name As String) As Long
         Return Scalar("SELECT COUNT(*) FROM EventsTrail WHERE EventName = @p0", name)
     End Function
+
+    ''' <summary>Plays the instrument: a socat pseudo-terminal at port whose other side is this test.</summary>
+    Protected Class Instrument
+        Implements IDisposable
+        Private ReadOnly Socat As Process
+
+        Public Sub New(ByVal port As String)
+            Socat = Process.Start(New ProcessStartInfo("socat", "-d pty,raw,echo=0,link=" & port & " STDIO") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+            WaitFor(Function() File.Exists(port))
+        End Sub
+
+        Public Sub Send(ByVal line As String)
+            Socat.StandardInput.Write(line & vbLf)
+            Socat.StandardInput.Flush()
+        End Sub
+
+        Public Function Receive() As String
+            Dim line As Tasks.Task(Of String) = Socat.StandardOutput.ReadLineAsync()
+            Return If(WaitFor(Function() line.IsCompleted), line.Result, Nothing)
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Socat.Kill()
+            Socat.Dispose()
+        End Sub
+    End Class
+
+    Protected Shared Sub AddProfile(ByVal tag As String, ByVal model As String, ByVal port As String)
+        Execute("INSERT INTO ProductSettings (ProdSrNo, ProdModel, ProdTag, ProdLocation, ProdComPort, ProdBaudrate, ProdParity, ProdDataBits, ProdStopBits, ProdCalDue) VALUES ('SN-1001', @p0, @p1, 'Lab 1', @p2, '9600', 'None', '8', '1', @p3)", model, tag, port, Today.AddYears(1))
+    End Sub
 
     Protected Shared Sub AddUser(ByVal name As String, ByVal password As String, ByVal operatorRole As Boolean, ByVal reviewerRole As Boolean, ByVal adminRole As Boolean)
         Execute("INSERT INTO UserInfo (UsrName, UsrPassword, UsrOperator, UsrReviewer, UsrAdmin, UsrFailedlAtempts, UsrPasswordChange, UserFullName, UserLocation, UserHint, UserAnswer, UserChangePassword, UserPasswordExpiry, UserMinimumChar, UserLogoutTime) VALUES (@p0, @p1, @p2, @p3, @p4, '0', @p5, @p0, 'Lab 2', 'Pet?', 'cat', 0, '90', '8', '15')", name, password, operatorRole, reviewerRole, adminRole, Now)
