@@ -9,13 +9,13 @@ shim() { gcc -shared -fPIC -o stubs/libptymodem.so stubs/ptymodem.c -ldl; }
 case "${1:-test}" in
 install)
   need=""
-  for p in mono-complete libmono-sqlite4.0-cil xvfb xauth sqlite3 socat gcc libc6-dev; do
+  for p in mono-complete libmono-sqlite4.0-cil xvfb xauth sqlite3 socat gcc libc6-dev cups cups-pdf poppler-utils; do
     dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
   done
   [ -z "$need" ] || { apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need; }
   ;;
 test)
-  shim || exit 1
+  shim && stubs/printer.sh || exit 1
   dotnet build tests/CalteMex.Tests -c Release -v q -nologo || exit 1
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
   log=$(mktemp) preload="$PWD/stubs/libptymodem.so"
@@ -27,7 +27,7 @@ test)
   [ "$((failed + errors))" -eq 0 ]
   ;;
 start)
-  shim || exit 1
+  shim && stubs/printer.sh || exit 1
   dotnet build src -c Release -v q -nologo || exit 1
   if [ -z "${DISPLAY:-}" ]; then
     Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &

@@ -23,7 +23,6 @@ Partial Public Class AuditFrm
         IdleTimer.Interval = iLogOffTime * 60000
         IdleTimer.Enabled = True
 
-        DGVEvents.AutoSize = True
 
         ' Clearing both flags means a close that is neither a timeout nor the Logout button leaves
         ' both False.
@@ -62,7 +61,6 @@ Partial Public Class AuditFrm
         IdleTimer.Interval = iLogOffTime * 60000
         IdleTimer.Enabled = True
 
-        DGVEvents.AutoSize = True
 
     End Sub
 

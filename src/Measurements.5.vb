@@ -202,11 +202,12 @@ Partial Public Class Measurements
         '
         If PageIndex < DataDGV.SelectedRows.Count Then
             ' The next PrintPage call prints the next selected row. Once the last row is printed,
-            ' HasMorePages stays False and the job ends.
+            ' HasMorePages stays False, the job ends and a print from the preview starts again at 1.
             PageIndex += 1
             e.HasMorePages = True
             Exit Sub
         End If
+        PageIndex = 1
     End Sub
 #End Region
 End Class

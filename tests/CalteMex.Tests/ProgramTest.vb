@@ -15,6 +15,7 @@ Public MustInherit Class ProgramTest
     Private Shared WithEvents Ticker As System.Windows.Forms.Timer
     Private Shared ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
     Private Shared Answered As Form
+    Private Shared ReadOnly Running As New List(Of Form)
     Private Shared IdleTicks As Integer
     Private Shared StepFailure As Exception
 
@@ -64,6 +65,7 @@ Public MustInherit Class ProgramTest
         Next
         Shown.Clear()
         Steps.Clear()
+        Running.Clear()
         StepFailure = Nothing
         Ticker = New System.Windows.Forms.Timer With {.Interval = 50}
         Ticker.Start()
@@ -93,40 +95,73 @@ Public MustInherit Class ProgramTest
 
     Private Shared Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
         Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
-        If top Is Nothing OrElse top Is Answered Then Return
+        If top IsNot Nothing AndAlso top Is Answered Then Return
+        Answered = Nothing
+        If top Is Nothing OrElse Running.Contains(top) Then Return
         Dim isBox As Boolean = top.GetType().Assembly IsNot GetType(CommonData).Assembly
-        If Steps.Count > 0 AndAlso Steps.Peek().Key Is If(isBox, Nothing, top.GetType()) Then
-            IdleTicks = 0
-            If isBox Then Answered = top
-            Dim action As Action(Of Form) = Steps.Dequeue().Value
-            top.BeginInvoke(Sub()
-                                Try
-                                    action(top)
-                                Catch ex As Exception
-                                    If StepFailure Is Nothing Then StepFailure = ex
-                                    top.Close()
-                                End Try
-                            End Sub)
+        Dim action As Action(Of Form)
+        If Steps.Count > 0 AndAlso (Steps.Peek().Key Is top.GetType() OrElse (isBox AndAlso Steps.Peek().Key Is Nothing)) Then
+            action = Steps.Dequeue().Value
         ElseIf isBox Then
-            Answered = top
-            top.BeginInvoke(Sub() Press(top, "OK"))
+            action = Sub(box) Press(box, "OK")
         Else
             IdleTicks += 1
             If IdleTicks > 400 Then
                 Shown.Add("Unhandled " & top.Name)
                 top.Close()
             End If
+            Return
         End If
+        IdleTicks = 0
+        If isBox Then Answered = top
+        Running.Add(top)
+        top.BeginInvoke(Sub()
+                            Try
+                                action(top)
+                            Catch ex As Exception
+                                If StepFailure Is Nothing Then StepFailure = ex
+                                top.Close()
+                            Finally
+                                Running.Remove(top)
+                            End Try
+                        End Sub)
     End Sub
 
     Private Shared Sub Press(ByVal box As Form, ByVal text As String)
         Dim message As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Shown.Add(If(message Is Nothing, box.Text, CStr(message.GetValue(box))))
-        Dim entry As TextBox = Controls(box).OfType(Of TextBox).FirstOrDefault()
+        Dim entry As TextBox = If(box.GetType() Is GetType(Form), Controls(box).OfType(Of TextBox).FirstOrDefault(), Nothing)
         If entry IsNot Nothing Then entry.Text = text
         Dim button As Button = Controls(box).OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = If(entry Is Nothing, text, "OK"))
         If button IsNot Nothing Then button.PerformClick() Else box.Close()
     End Sub
+
+    ''' <summary>The pages that the print preview p shows.</summary>
+    Protected Shared Function PreviewPages(ByVal p As PrintPreviewDialog) As Integer
+        Dim pages As FieldInfo = GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance)
+        WaitFor(Function() pages.GetValue(p.PrintPreviewControl) IsNot Nothing)
+        Return DirectCast(pages.GetValue(p.PrintPreviewControl), Array).Length
+    End Function
+
+    ''' <summary>Prints the preview's document on the default printer (stubs/printer.sh), as Mono's preview print button does not, and returns the text of the PDF that comes out.</summary>
+    Protected Shared Function PrintedText(ByVal p As PrintPreviewDialog) As String
+        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Directory.CreateDirectory(folder)
+        Dim before As String() = Directory.GetFiles(folder)
+        p.Document.PrintController = New Drawing.Printing.StandardPrintController
+        p.Document.Print()
+        Dim text As String = Nothing
+        WaitFor(Function()
+                    For Each pdf As String In Directory.GetFiles(folder).Except(before)
+                        Dim pdftotext As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout " & pdf & " -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                        text = pdftotext.StandardOutput.ReadToEnd()
+                        pdftotext.WaitForExit()
+                        If pdftotext.ExitCode = 0 Then Return True
+                    Next
+                    Return False
+                End Function, 60)
+        Return text
+    End Function
 
     Protected Shared Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Controls(c)))
@@ -188,6 +223,10 @@ Public MustInherit Class ProgramTest
 
     Protected Shared Sub AddProfile(ByVal tag As String, ByVal model As String, ByVal port As String)
         Execute("INSERT INTO ProductSettings (ProdSrNo, ProdModel, ProdTag, ProdLocation, ProdComPort, ProdBaudrate, ProdParity, ProdDataBits, ProdStopBits, ProdCalDue) VALUES ('SN-1001', @p0, @p1, 'Lab 1', @p2, '9600', 'None', '8', '1', @p3)", model, tag, port, Today.AddYears(1))
+    End Sub
+
+    Protected Shared Sub AddReading(ByVal sample As String, ByVal batch As String, ByVal tag As String, ByVal location As String, ByVal operatorName As String, ByVal time As Date)
+        Execute("INSERT INTO Measurements (SampleName, BatchNo, JobRef, TestName, Rotation, ISS, ISS_TC, S_R, Conc, Purity, Pol, Temp, Length, WaveLength, ProdTag, Acceptance, DtTime, UserId, InstruLocation) VALUES (@p0, @p1, 'J-1', 'Purity', '12.345°', ' ', ' ', ' ', ' ', ' ', ' ', '20.0°C', '200.00 mm', '589 nm', @p2, 'Un-Accepted', @p3, @p4, @p5)", sample, batch, tag, time, operatorName, location)
     End Sub
 
     Protected Shared Sub AddUser(ByVal name As String, ByVal password As String, ByVal operatorRole As Boolean, ByVal reviewerRole As Boolean, ByVal adminRole As Boolean)
