@@ -14,6 +14,7 @@ Public MustInherit Class ProgramTest
     Private Shared UiThread As Thread
     Private Shared WithEvents Ticker As System.Windows.Forms.Timer
     Private Shared ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private Shared ReadOnly Answers As New Queue(Of String)
     Private Shared Answered As Form
     Private Shared ReadOnly Running As New List(Of Form)
     Private Shared IdleTicks As Integer
@@ -65,6 +66,7 @@ Public MustInherit Class ProgramTest
         Next
         Shown.Clear()
         Steps.Clear()
+        Answers.Clear()
         Running.Clear()
         StepFailure = Nothing
         Ticker = New System.Windows.Forms.Timer With {.Interval = 50}
@@ -84,7 +86,7 @@ Public MustInherit Class ProgramTest
     ''' <summary>Queues the answers to the next message or input boxes: a button's text, or the text to type.</summary>
     Protected Shared Sub Answer(ByVal ParamArray answers() As String)
         For Each text As String In answers
-            Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(Nothing, Sub(box) Press(box, text)))
+            ProgramTest.Answers.Enqueue(text)
         Next
     End Sub
 
@@ -100,10 +102,11 @@ Public MustInherit Class ProgramTest
         If top Is Nothing OrElse Running.Contains(top) Then Return
         Dim isBox As Boolean = top.GetType().Assembly IsNot GetType(CommonData).Assembly
         Dim action As Action(Of Form)
-        If Steps.Count > 0 AndAlso (Steps.Peek().Key Is top.GetType() OrElse (isBox AndAlso Steps.Peek().Key Is Nothing)) Then
+        If Steps.Count > 0 AndAlso Steps.Peek().Key Is top.GetType() Then
             action = Steps.Dequeue().Value
         ElseIf isBox Then
-            action = Sub(box) Press(box, "OK")
+            Dim text As String = If(Answers.Count > 0, Answers.Dequeue(), "OK")
+            action = Sub(box) Press(box, text)
         Else
             IdleTicks += 1
             If IdleTicks > 400 Then
