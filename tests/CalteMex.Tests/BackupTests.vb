@@ -1,0 +1,60 @@
+Imports System.Text.RegularExpressions
+
+Public Class BackupTests
+    Inherits ProgramTest
+
+    Private Shared Sub OpenAsAdministrator(ByVal [step] As Action(Of CalteMex.BackupFrm))
+        AddUser("boss", "Boss#2024", False, False, True)
+        Login("boss", "Boss#2024")
+        InForm([step])
+        InForm(Of CalteMex.BackupFrm)(Sub(f) f.Logout.PerformClick())
+        Forms.PageSelection.BackupBtn.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub BackupWritesADatedCopyAndRestoreBringsBackTheNewest()
+        Run(Sub()
+                Directory.CreateDirectory("bk")
+                Directory.CreateDirectory("rs")
+                File.Copy("Data.mdb", "rs/Data 250101 0101AM.bak")
+                AddReading("Restored", "B-1", "POL-1", "Lab 1", "oper", Now)
+                File.Copy("Data.mdb", "rs/Data 260101 0101AM.bak")
+                File.Copy("Data.mdb", "rs/Other 270101 0101AM.bak")
+                Execute("DELETE FROM Measurements")
+                OpenAsAdministrator(Sub(f)
+                                        f.BackupPathTBox.Text = Path.GetFullPath("bk")
+                                        f.BackupBtn.PerformClick()
+                                        f.RestorePathBtn.Text = Path.GetFullPath("rs")
+                                        f.RestoreBtn.PerformClick()
+                                    End Sub)
+                Dim backup As String = Path.GetFileName(Directory.GetFiles("bk").Single())
+                Assert.Matches("^Data \d{6} \d{4}(AM|PM)\.bak$", backup)
+                Assert.Contains("Backup restored successfully !!", Shown)
+                Assert.Single(Directory.GetFiles(".", "Data *.old"))
+                Assert.Equal("Restored", Scalar("SELECT SampleName FROM Measurements"))
+                Assert.Equal(1L, Events("Data restored"))
+                Assert.Equal(1L, Events("boss Logged out"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AutoBackupIntervalIsClampedAndSavedWithItsFolder()
+        Dim intervals As New List(Of String)
+        Run(Sub()
+                OpenAsAdministrator(Sub(f)
+                                        For Each value As String In {"0", "5000", "30"}
+                                            f.AutoBackupTimeTB.Focus()
+                                            f.AutoBackupTimeTB.Text = value
+                                            f.AutobackupPathTB.Focus()
+                                            intervals.Add(f.AutoBackupTimeTB.Text)
+                                        Next
+                                        f.FolderBrowser1.SelectedPath = Path.GetFullPath(".")
+                                        f.BrowseAutobackup.PerformClick()
+                                    End Sub)
+                Assert.Equal("1 999 30 30", Scalar("SELECT group_concat(AutoBackTime, ' ') FROM (SELECT AutoBackTime FROM Settings ORDER BY rowid LIMIT -1 OFFSET 1)"))
+                Assert.Equal(Path.GetFullPath("."), Scalar("SELECT BackupPath FROM Settings ORDER BY rowid DESC LIMIT 1"))
+                Assert.Equal(1L, Events("Administrator settings changed"))
+            End Sub)
+        Assert.Equal({"1", "999", "30"}, intervals)
+    End Sub
+End Class
