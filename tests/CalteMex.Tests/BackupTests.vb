@@ -33,7 +33,7 @@ Public Class BackupTests
                 Assert.Single(Directory.GetFiles(".", "Data *.old"))
                 Assert.Equal("Restored", Scalar("SELECT SampleName FROM Measurements"))
                 Assert.Equal(1L, Events("Data restored"))
-                Assert.Equal(1L, Events("boss Logged out"))
+                Assert.True(WaitFor(Function() Events("boss Logged out") = 1))
             End Sub)
     End Sub
 

@@ -24,10 +24,12 @@ Public Class InstrumentTests
     Public Sub ProfilesAreSavedUpdatedAddedLoadedAndDeleted()
         Dim ports As New List(Of String)
         Dim loaded As String = Nothing
+        Dim port As String = Nothing
         Run(Sub()
                 OpenAsAdministrator(Sub(f)
                                         ports.AddRange(f.SelectComPortCBox.Items.Cast(Of String))
                                         Fill(f, "POL-1", 2, "SN-1001", "Lab 1", 0, 1)
+                                        port = f.SelectComPortCBox.Text
                                         f.InstrumentSaveBtn.PerformClick()
                                         f.ModelnameCBox.SelectedItem = "SAC-i 589/882"
                                         f.InstrumentSaveBtn.PerformClick()
@@ -45,7 +47,7 @@ Public Class InstrumentTests
                                         f.InstrumentDeleteBtn.PerformClick()
                                     End Sub)
                 Assert.Contains("Command ignored. The instrument already exists !!", Shown)
-                Assert.Equal("POL-1 SAC-i 589/882 SN-1001 Lab 1 /dev/ttyS0 9600", Scalar("SELECT group_concat(ProdTag||' '||ProdModel||' '||ProdSrNo||' '||ProdLocation||' '||ProdComPort||' '||ProdBaudrate) FROM ProductSettings"))
+                Assert.Equal("POL-1 SAC-i 589/882 SN-1001 Lab 1 " & port & " 9600", Scalar("SELECT group_concat(ProdTag||' '||ProdModel||' '||ProdSrNo||' '||ProdLocation||' '||ProdComPort||' '||ProdBaudrate) FROM ProductSettings"))
                 For Each name As String In {"A new instrument added", "Instrument details updated", "New instrument addition", "Deleted an instrument"}
                     Assert.Equal(1L, Events(name))
                 Next

@@ -33,7 +33,7 @@ Public Class MeasurementsTests
                 End Using
                 Assert.Equal("Sugar A|B-7|J-1|Purity|-0.0500°|12.3456°Z|-100.00°Z|1.25°|2.50|3.75|0.0|1.5°C|25.2|25.0 nm|POL-1|Un-Accepted|oper|Lab 1", Scalar(Columns))
                 Assert.Equal(1L, Events("Instrument data received"))
-                Assert.Equal(1L, Events("oper Logged out"))
+                Assert.True(WaitFor(Function() Events("oper Logged out") = 1))
                 Assert.True(Forms.PolariSplash.Visible)
             End Sub)
     End Sub

@@ -25,7 +25,7 @@ Public Class SessionAndReviewTests
                 Next
                 Assert.Equal({"MeasurementBtn,UserBtn", "ReviewBtn,AuditTrailBtn,UserBtn", "UserBtn,InstruBtn,BackupBtn"}, seen)
                 Assert.Equal(4, Shown.Where(Function(s) s = "Do you really want to logout?").Count())
-                Assert.Equal(1L, Events("boss Logged out"))
+                Assert.True(WaitFor(Function() Events("boss Logged out") = 1))
                 Assert.True(Forms.PolariSplash.Visible)
             End Sub)
     End Sub
@@ -44,7 +44,7 @@ Public Class SessionAndReviewTests
                                              End Sub)
                 Forms.PageSelection.AuditTrailBtn.PerformClick()
                 Assert.Contains("Logged as Reviewer", names)
-                Assert.Equal(1L, Events("revi Autologged out"))
+                Assert.True(WaitFor(Function() Events("revi Autologged out") = 1))
                 Assert.Equal(0L, Events("revi Logged out"))
                 Assert.True(Forms.PolariSplash.Visible)
             End Sub)

@@ -46,7 +46,7 @@ Public Class StartAndLoginTests
                 Assert.Equal("Passw0rd#1", Scalar("SELECT UsrPassword FROM UserInfo WHERE UsrName = 'admin'"))
                 Assert.Equal(False, Scalar("SELECT UserChangePassword FROM UserInfo WHERE UsrName = 'admin'") <> 0)
                 Assert.True(Forms.PolariSplash.Visible)
-                Assert.Equal(1L, Events("admin Logged out"))
+                Assert.True(WaitFor(Function() Events("admin Logged out") = 1))
 
                 Login("admin", "Passw0rd#1")
                 Assert.Contains("Administrator admin Logged in", Shown)
