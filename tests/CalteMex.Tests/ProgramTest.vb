@@ -75,7 +75,12 @@ Public MustInherit Class ProgramTest
 
     Private Shared Sub Finish()
         Ticker.Dispose()
-        For Each form As PropertyInfo In GetType(CalteMex.My.MyProject.MyForms).GetProperties()
+        For Each form As FieldInfo In GetType(CalteMex.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.Instance)
+            Dim instance As Object = form.GetValue(Forms)
+            If instance Is Nothing Then Continue For
+            For Each timer As FieldInfo In instance.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(System.Windows.Forms.Timer))
+                If timer.GetValue(instance) IsNot Nothing Then DirectCast(timer.GetValue(instance), System.Windows.Forms.Timer).Dispose()
+            Next
             form.SetValue(Forms, Nothing)
         Next
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray()

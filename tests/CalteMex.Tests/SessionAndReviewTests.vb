@@ -18,15 +18,15 @@ Public Class SessionAndReviewTests
                     If user = "boss" Then
                         Answer("No")
                         Forms.PageSelection.Close()
-                        Assert.True(Forms.PageSelection.Visible)
+                        Assert.False(WaitFor(Function() Forms.PolariSplash.Visible, 1))
                     End If
                     Answer("Yes")
                     Forms.PageSelection.Close()
+                    Assert.True(WaitFor(Function() Forms.PolariSplash.Visible))
                 Next
                 Assert.Equal({"MeasurementBtn,UserBtn", "ReviewBtn,AuditTrailBtn,UserBtn", "UserBtn,InstruBtn,BackupBtn"}, seen)
                 Assert.Equal(4, Shown.Where(Function(s) s = "Do you really want to logout?").Count())
                 Assert.True(WaitFor(Function() Events("boss Logged out") = 1))
-                Assert.True(Forms.PolariSplash.Visible)
             End Sub)
     End Sub
 
