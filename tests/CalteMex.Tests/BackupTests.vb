@@ -3,14 +3,6 @@ Imports System.Text.RegularExpressions
 Public Class BackupTests
     Inherits ProgramTest
 
-    Private Shared Sub OpenAsAdministrator(ByVal [step] As Action(Of CalteMex.BackupFrm))
-        AddUser("boss", "Boss#2024", False, False, True)
-        Login("boss", "Boss#2024")
-        InForm([step])
-        InForm(Of CalteMex.BackupFrm)(Sub(f) f.Logout.PerformClick())
-        Forms.PageSelection.BackupBtn.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub BackupWritesADatedCopyAndRestoreBringsBackTheNewest()
         Run(Sub()
@@ -21,7 +13,7 @@ Public Class BackupTests
                 File.Copy("Data.mdb", "rs/Data 260101 0101AM.bak")
                 File.Copy("Data.mdb", "rs/Other 270101 0101AM.bak")
                 Execute("DELETE FROM Measurements")
-                OpenAsAdministrator(Sub(f)
+                OpenAsAdministrator(Of CalteMex.BackupFrm)(Function(m) m.BackupBtn, Sub(f)
                                         f.BackupPathTBox.Text = Path.GetFullPath("bk")
                                         f.BackupBtn.PerformClick()
                                         f.RestorePathBtn.Text = Path.GetFullPath("rs")
@@ -41,7 +33,7 @@ Public Class BackupTests
     Public Sub AutoBackupIntervalIsClampedAndSavedWithItsFolder()
         Dim intervals As New List(Of String)
         Run(Sub()
-                OpenAsAdministrator(Sub(f)
+                OpenAsAdministrator(Of CalteMex.BackupFrm)(Function(m) m.BackupBtn, Sub(f)
                                         For Each value As String In {"0", "5000", "30"}
                                             f.AutoBackupTimeTB.Focus()
                                             f.AutoBackupTimeTB.Text = value

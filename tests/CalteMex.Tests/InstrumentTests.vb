@@ -10,23 +10,13 @@ Public Class InstrumentTests
         f.SetBaudrateCBox.SelectedIndex = baud
     End Sub
 
-    Private Shared Sub OpenAsAdministrator(ByVal ParamArray steps() As Action(Of CalteMex.InstrumentFrm))
-        AddUser("boss", "Boss#2024", False, False, True)
-        Login("boss", "Boss#2024")
-        For Each [step] As Action(Of CalteMex.InstrumentFrm) In steps
-            InForm([step])
-        Next
-        InForm(Of CalteMex.InstrumentFrm)(Sub(f) f.Logout.PerformClick())
-        Forms.PageSelection.InstruBtn.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub ProfilesAreSavedUpdatedAddedLoadedAndDeleted()
         Dim ports As New List(Of String)
         Dim loaded As String = Nothing
         Dim port As String = Nothing
         Run(Sub()
-                OpenAsAdministrator(Sub(f)
+                OpenAsAdministrator(Of CalteMex.InstrumentFrm)(Function(m) m.InstruBtn, Sub(f)
                                         ports.AddRange(f.SelectComPortCBox.Items.Cast(Of String))
                                         Fill(f, "POL-1", 2, "SN-1001", "Lab 1", 0, 1)
                                         port = f.SelectComPortCBox.Text
@@ -59,7 +49,7 @@ Public Class InstrumentTests
     <Fact>
     Public Sub ShortOrMissingFieldsAreRefused()
         Run(Sub()
-                OpenAsAdministrator(Sub(f)
+                OpenAsAdministrator(Of CalteMex.InstrumentFrm)(Function(m) m.InstruBtn, Sub(f)
                                         For Each bad As Action In {Sub() f.TagCBox.Text = "P1", Sub() f.ModelnameCBox.SelectedIndex = -1, Sub() f.SrNoTBox.Text = "S1",
                                                                    Sub() f.LocationTBox.Text = "L1", Sub() f.SelectComPortCBox.SelectedIndex = -1, Sub() f.SetBaudrateCBox.SelectedIndex = -1}
                                             Fill(f, "POL-1", 2, "SN-1001", "Lab 1", 0, 1)

@@ -241,6 +241,17 @@ Public MustInherit Class ProgramTest
         Execute("INSERT INTO UserInfo (UsrName, UsrPassword, UsrOperator, UsrReviewer, UsrAdmin, UsrFailedlAtempts, UsrPasswordChange, UserFullName, UserLocation, UserHint, UserAnswer, UserChangePassword, UserPasswordExpiry, UserMinimumChar, UserLogoutTime) VALUES (@p0, @p1, @p2, @p3, @p4, '0', @p5, @p0, 'Lab 2', 'Pet?', 'cat', 0, '90', '8', '15')", name, password, operatorRole, reviewerRole, adminRole, Now)
     End Sub
 
+    ''' <summary>Logs in a new administrator, opens the screen T behind the menu button, runs the steps there and logs out.</summary>
+    Protected Shared Sub OpenAsAdministrator(Of T As Form)(ByVal menuButton As Func(Of CalteMex.PageSelection, Button), ByVal ParamArray steps() As Action(Of T))
+        AddUser("boss", "Boss#2024", False, False, True)
+        Login("boss", "Boss#2024")
+        For Each [step] As Action(Of T) In steps
+            InForm([step])
+        Next
+        InForm(Of T)(Sub(f) DirectCast(f.Controls.Find("Logout", True)(0), Button).PerformClick())
+        menuButton(Forms.PageSelection).PerformClick()
+    End Sub
+
     ''' <summary>Types name and password into the splash's login and presses Login.</summary>
     Protected Shared Sub Login(ByVal name As String, ByVal password As String)
         Forms.PolariSplash.Show()

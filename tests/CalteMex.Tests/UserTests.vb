@@ -1,16 +1,6 @@
 Public Class UserTests
     Inherits ProgramTest
 
-    Private Shared Sub OpenAsAdministrator(ByVal ParamArray steps() As Action(Of CalteMex.UserFrm))
-        AddUser("boss", "Boss#2024", False, False, True)
-        Login("boss", "Boss#2024")
-        For Each [step] As Action(Of CalteMex.UserFrm) In steps
-            InForm([step])
-        Next
-        InForm(Of CalteMex.UserFrm)(Sub(f) f.Logout.PerformClick())
-        Forms.PageSelection.UserBtn.PerformClick()
-    End Sub
-
     Private Shared Sub NewUser(ByVal f As CalteMex.UserFrm, ByVal name As String, ByVal password As String, ByVal confirmation As String, ByVal hint As String, ByVal answer As String)
         f.UserNameCBox.Text = name
         f.UserPasswordTBox.Text = password
@@ -26,7 +16,7 @@ Public Class UserTests
     <Fact>
     Public Sub AddedUserMustUpdateItsDetailsAtFirstLogin()
         Run(Sub()
-                OpenAsAdministrator(Sub(f) NewUser(f, "newop", "Newop#2024", "Newop#2024", "Pet?", "dog"))
+                OpenAsAdministrator(Of CalteMex.UserFrm)(Function(m) m.UserBtn, Sub(f) NewUser(f, "newop", "Newop#2024", "Newop#2024", "Pet?", "dog"))
                 Assert.Equal("1 0 0 1", Scalar("SELECT UsrOperator||' '||UsrReviewer||' '||UsrAdmin||' '||UserChangePassword FROM UserInfo WHERE UsrName = 'newop'"))
                 Assert.Equal(1L, Events("New user addition"))
 
@@ -39,7 +29,7 @@ Public Class UserTests
     <Fact>
     Public Sub AddRefusesBadNamesPasswordsAndMissingHints()
         Run(Sub()
-                OpenAsAdministrator(Sub(f)
+                OpenAsAdministrator(Of CalteMex.UserFrm)(Function(m) m.UserBtn, Sub(f)
                                         NewUser(f, "abc", "Abcd#2024", "Abcd#2024", "Pet?", "dog")
                                         NewUser(f, "abcd", "Ab#1", "Ab#1", "Pet?", "dog")
                                         NewUser(f, "abcd", "Abcd#2024", "Abcd#2025", "Pet?", "dog")
@@ -59,7 +49,7 @@ Public Class UserTests
         Run(Sub()
                 AddUser("oper", "Oper#2024", True, False, False)
                 Execute("UPDATE UserInfo SET UsrFailedlAtempts = '6' WHERE UsrName = 'oper'")
-                OpenAsAdministrator(Sub(f)
+                OpenAsAdministrator(Of CalteMex.UserFrm)(Function(m) m.UserBtn, Sub(f)
                                         f.UserNameCBox.Text = "boss"
                                         f.AdminCB.Checked = False
                                         f.Button2.PerformClick()
@@ -91,7 +81,7 @@ Public Class UserTests
     Public Sub FieldLimitsHoldWhenLeavingTheBoxes()
         Dim values As New List(Of String)
         Run(Sub()
-                OpenAsAdministrator(Sub(f)
+                OpenAsAdministrator(Of CalteMex.UserFrm)(Function(m) m.UserBtn, Sub(f)
                                         For Each entry As KeyValuePair(Of TextBox, String) In {New KeyValuePair(Of TextBox, String)(f.PassRenewalTimeTBox, "5"), New KeyValuePair(Of TextBox, String)(f.PassRenewalTimeTBox, "0"),
                                                                                                 New KeyValuePair(Of TextBox, String)(f.PassRenewalTimeTBox, "5000"), New KeyValuePair(Of TextBox, String)(f.MinPassLengthTBox, "3"),
                                                                                                 New KeyValuePair(Of TextBox, String)(f.MinPassLengthTBox, "30"), New KeyValuePair(Of TextBox, String)(f.AutoLogoutTimeTBox, "0"),
