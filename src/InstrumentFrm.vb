@@ -43,7 +43,6 @@ Partial Public Class InstrumentFrm
             ' The tag list follows the order of the rows as filled.
             TagCBox.Items.Add(TableProd1.Rows(i).Item(TableProd1.ProdTagColumn.Ordinal))
         Next
-        DataGridView3.AutoSize = True
 
     End Sub
 

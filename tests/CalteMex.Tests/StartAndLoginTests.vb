@@ -105,4 +105,16 @@ Public Class StartAndLoginTests
                 Assert.True(Forms.PageSelection.Visible)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SplashShowsItsLoginAndCloseButtonsWholeAfterFadingIn()
+        Run(Sub()
+                Dim splash As CalteMex.PolariSplash = Forms.PolariSplash
+                splash.Show()
+                Assert.True(WaitFor(Function() splash.SplashClose.Visible, 30))
+                For Each button As Button In {splash.LoginBtn, splash.SplashClose}
+                    Assert.True(splash.ClientRectangle.Contains(splash.RectangleToClient(button.RectangleToScreen(button.ClientRectangle))), button.Name)
+                Next
+            End Sub)
+    End Sub
 End Class
