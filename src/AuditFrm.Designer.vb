@@ -97,6 +97,7 @@ Partial Class AuditFrm
         Me.DGVEvents.ReadOnly = True
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DGVEvents.RowsDefaultCellStyle = DataGridViewCellStyle3
+        Me.DGVEvents.RowTemplate.Height = 24
         Me.DGVEvents.Size = New System.Drawing.Size(862, 526)
         Me.DGVEvents.TabIndex = 2
         '
@@ -163,7 +164,7 @@ Partial Class AuditFrm
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel9, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel9, 1, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.GroupBox5, 0, 0)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)

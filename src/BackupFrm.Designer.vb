@@ -57,7 +57,7 @@ Partial Class BackupFrm
         Me.TableLayoutPanel29.ColumnCount = 2
         Me.TableLayoutPanel29.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel29.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel29.Controls.Add(Me.TableLayoutPanel3, 0, 0)
+        Me.TableLayoutPanel29.Controls.Add(Me.TableLayoutPanel3, 1, 0)
         Me.TableLayoutPanel29.Controls.Add(Me.GroupBox6, 0, 0)
         Me.TableLayoutPanel29.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel29.Location = New System.Drawing.Point(8, 8)

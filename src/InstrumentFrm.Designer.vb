@@ -158,6 +158,7 @@ Partial Class InstrumentFrm
         Me.DataGridView3.RowHeadersDefaultCellStyle = DataGridViewCellStyle4
         DataGridViewCellStyle5.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DataGridView3.RowsDefaultCellStyle = DataGridViewCellStyle5
+        Me.DataGridView3.RowTemplate.Height = 24
         Me.DataGridView3.Size = New System.Drawing.Size(1002, 285)
         Me.DataGridView3.TabIndex = 14
         '

@@ -160,6 +160,7 @@ Partial Class Measurements
         Me.DataDGV.Location = New System.Drawing.Point(3, 294)
         Me.DataDGV.Name = "DataDGV"
         Me.DataDGV.ReadOnly = True
+        Me.DataDGV.RowTemplate.Height = 24
         Me.DataDGV.Size = New System.Drawing.Size(1002, 285)
         Me.DataDGV.TabIndex = 12
         Me.MeasurementTooltip.SetToolTip(Me.DataDGV, "List of measurement taken recently")

@@ -151,6 +151,7 @@ Partial Class ReviewFrm
         DataGridViewCellStyle16.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle16.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.ReviewDGV.RowHeadersDefaultCellStyle = DataGridViewCellStyle16
+        Me.ReviewDGV.RowTemplate.Height = 24
         Me.ReviewDGV.Size = New System.Drawing.Size(1002, 285)
         Me.ReviewDGV.TabIndex = 12
         '
@@ -485,7 +486,7 @@ Partial Class ReviewFrm
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 110.0!))
-        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel9, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel9, 1, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.GroupBox4, 0, 0)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
@@ -501,7 +502,7 @@ Partial Class ReviewFrm
         Me.TableLayoutPanel9.BackColor = System.Drawing.SystemColors.Window
         Me.TableLayoutPanel9.ColumnCount = 1
         Me.TableLayoutPanel9.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel9.Controls.Add(Me.SinglePageReport, 0, 2)
+        Me.TableLayoutPanel9.Controls.Add(Me.SinglePageReport, 0, 3)
         Me.TableLayoutPanel9.Controls.Add(Me.Logout, 0, 6)
         Me.TableLayoutPanel9.Controls.Add(Me.PictureBox1, 0, 7)
         Me.TableLayoutPanel9.Controls.Add(Me.ReviewerPrint, 0, 0)

@@ -62,4 +62,24 @@ Public Class InstrumentTests
                 Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM ProductSettings"))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SavedProfileTextIsDrawnInsideItsGridRow()
+        Dim dark As Integer
+        Run(Sub()
+                AddProfile("POL-1", "SAC-i", "/dev/ttyS0")
+                OpenAsAdministrator(Of CalteMex.InstrumentFrm)(Function(m) m.InstruBtn, Sub(f)
+                                        Dim cell As Rectangle = f.DataGridView3.GetCellDisplayRectangle(1, 0, False)
+                                        Using shot As New Bitmap(f.DataGridView3.Width, f.DataGridView3.Height)
+                                            f.DataGridView3.DrawToBitmap(shot, New Rectangle(Point.Empty, shot.Size))
+                                            For x As Integer = cell.Left + 2 To cell.Right - 3
+                                                For y As Integer = cell.Top + 2 To cell.Bottom - 3
+                                                    If shot.GetPixel(x, y).GetBrightness() < 0.3 Then dark += 1
+                                                Next
+                                            Next
+                                        End Using
+                                    End Sub)
+            End Sub)
+        Assert.True(dark > 20, dark & " dark pixels in the serial number cell")
+    End Sub
 End Class

@@ -120,4 +120,28 @@ Public Class SessionAndReviewTests
             End Sub)
         Assert.Equal({"Rejected", "Accepted", "Un-Accepted"}, cells)
     End Sub
+
+    Private Shared Function Bounds(Of T As Form)(ByVal menuButton As Func(Of CalteMex.PageSelection, Button), ByVal ParamArray names() As String) As Rectangle()
+        Dim found As Rectangle() = Nothing
+        Login("boss", "Boss#2024")
+        InForm(Of T)(Sub(f)
+                         found = names.Select(Function(n) f.Controls.Find(n, True)(0).Bounds).ToArray()
+                         DirectCast(f.Controls.Find("Logout", True)(0), Button).PerformClick()
+                     End Sub)
+        menuButton(Forms.PageSelection).PerformClick()
+        Return found
+    End Function
+
+    <Fact>
+    Public Sub ReviewAuditAndBackupShowTheirGroupLeftOfTheButtonColumn()
+        Run(Sub()
+                AddUser("boss", "Boss#2024", False, True, True)
+                Dim review As Rectangle() = Bounds(Of CalteMex.ReviewFrm)(Function(m) m.ReviewBtn, "GroupBox4", "TableLayoutPanel9", "RejectBtn", "SinglePageReport")
+                Assert.True(review(3).Top > review(2).Top, "Report below Reject")
+                For Each screen As Rectangle() In {review, Bounds(Of CalteMex.AuditFrm)(Function(m) m.AuditTrailBtn, "GroupBox5", "TableLayoutPanel9"),
+                                                   Bounds(Of CalteMex.BackupFrm)(Function(m) m.BackupBtn, "GroupBox6", "TableLayoutPanel3")}
+                    Assert.True(screen(0).Width > 500 AndAlso screen(1).Width <= 110 AndAlso screen(1).Left >= screen(0).Right, screen(0).ToString() & " " & screen(1).ToString())
+                Next
+            End Sub)
+    End Sub
 End Class
