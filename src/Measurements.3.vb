@@ -304,7 +304,7 @@ Partial Public Class Measurements
                 ' every tag as the previous reading set it.
                 If ScaleUsedString = "A.R." Then
                     SelAOR.Tag = ReadingString & "°"
-                    SelAOR.Select()
+                    SelAOR.Checked = True
                     SelSpecRot.Tag = ""
                     SelISS.Tag = ""
                     SelISSTC.Tag = ""
@@ -312,7 +312,7 @@ Partial Public Class Measurements
                     SelConc.Tag = ""
                 ElseIf ScaleUsedString = "S.R." Then
                     SelSpecRot.Tag = ReadingString & "°"
-                    SelSpecRot.Select()
+                    SelSpecRot.Checked = True
                     SelAOR.Tag = ""
                     SelISS.Tag = ""
                     SelISSTC.Tag = ""
@@ -320,7 +320,7 @@ Partial Public Class Measurements
                     SelConc.Tag = ""
                 ElseIf ScaleUsedString = "ISS" Then
                     SelISS.Tag = ReadingString & "°Z"
-                    SelISS.Select()
+                    SelISS.Checked = True
                     SelAOR.Tag = ""
                     SelSpecRot.Tag = ""
                     SelISSTC.Tag = ""
@@ -328,7 +328,7 @@ Partial Public Class Measurements
                     SelConc.Tag = ""
                 ElseIf ScaleUsedString = "ISSTC" Then
                     SelISSTC.Tag = ReadingString & "°Z"
-                    SelISSTC.Select()
+                    SelISSTC.Checked = True
                     SelAOR.Tag = ""
                     SelSpecRot.Tag = ""
                     SelISS.Tag = ""
@@ -336,7 +336,7 @@ Partial Public Class Measurements
                     SelConc.Tag = ""
                 ElseIf ScaleUsedString = "PURITY" Then
                     SelPurity.Tag = ReadingString
-                    SelPurity.Select()
+                    SelPurity.Checked = True
                     SelAOR.Tag = ""
                     SelSpecRot.Tag = ""
                     SelISS.Tag = ""
@@ -344,7 +344,7 @@ Partial Public Class Measurements
                     SelConc.Tag = ""
                 ElseIf ScaleUsedString = "CONC." Then
                     SelConc.Tag = ReadingString & "g/100cm3"
-                    SelConc.Select()
+                    SelConc.Checked = True
                     SelAOR.Tag = ""
                     SelSpecRot.Tag = ""
                     SelISS.Tag = ""
@@ -352,7 +352,7 @@ Partial Public Class Measurements
                     SelPurity.Tag = ""
                 ElseIf ScaleUsedString = "QUARTZTC" Then
                     SelAOR.Tag = ReadingString & "°"
-                    SelAOR.Select()
+                    SelAOR.Checked = True
                     SelSpecRot.Tag = ""
                     SelISS.Tag = ""
                     SelISSTC.Tag = ""

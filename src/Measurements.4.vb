@@ -373,7 +373,7 @@ Partial Public Class Measurements
         SerialPollTimer.Interval = 100
         SerialPollTimer.Enabled = True
 
-        SelAOR.Select()
+        SelAOR.Checked = True
 
         ' Both flags start False, so closing the screen any other way is reported as neither an
         ' automatic nor an operator logout.

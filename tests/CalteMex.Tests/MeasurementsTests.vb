@@ -74,4 +74,24 @@ Public Class MeasurementsTests
                 Assert.Equal(2L, Events("Instrument data received"))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SacIReadingInAnotherScaleChecksThatScaleAndShowsItsValue()
+        Run(Sub()
+                Using device As New Instrument(Port)
+                    OpenAsOperator("SAC-i")
+                    InForm(Of CalteMex.Measurements)(Sub(f)
+                                                         f.SelectInstrument.SelectedIndex = 0
+                                                         f.StartBtn.PerformClick()
+                                                         Assert.True(f.SelAOR.Checked)
+                                                         device.Send("Label=S2,Time=10:05:00,Scale=ISS,Result=-3.21,Scale2=A.R.,Result2=1.5,Temp=20.1,TubeLg[mm]=100.00,Wavelength[nm]=589,")
+                                                         Assert.True(WaitFor(Function() f.DataDGV.Rows.Count = 1))
+                                                         Assert.True(f.SelISS.Checked)
+                                                         Assert.Equal("-3.21°Z International Sugar Scale", f.ReadingLbl.Text & " " & f.ReadScaleName.Text)
+                                                         f.Logout.PerformClick()
+                                                     End Sub)
+                    Forms.PageSelection.MeasurementBtn.PerformClick()
+                End Using
+            End Sub)
+    End Sub
 End Class
