@@ -10,7 +10,7 @@ shim() { gcc -shared -fPIC -o stubs/libptymodem.so stubs/ptymodem.c -ldl; }
 case "${1:-test}" in
 install)
   need=""
-  for p in mono-complete libmono-sqlite4.0-cil xvfb xauth sqlite3 socat gcc libc6-dev cups cups-pdf poppler-utils fonts-liberation2; do
+  for p in mono-complete libmono-sqlite4.0-cil xvfb xauth sqlite3 socat gcc libc6-dev cups cups-pdf poppler-utils fonts-liberation2 fonts-urw-base35; do
     dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
   done
   [ -z "$need" ] || { apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need; }
