@@ -345,7 +345,7 @@ Partial Public Class InstrumentFrm
     ''' Column visibility changes only here, when the menu closes, so ticks count only once the menu
     ''' shuts, whichever way it was closed.
     ''' </summary>
-    Private Sub InstrumentCM_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles InstrumentCM.Closed
+    Private Sub InstrumentCM_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles InstrumentCM.Closed, InstrumentCM.VisibleChanged
 
         IdleTimer.Enabled = False
         IdleTimer.Interval = CommonData.iLogOffTime * 60 * 1000

@@ -135,7 +135,7 @@ Partial Public Class Measurements
         End If
     End Sub
 
-    Private Sub MeasurementCM_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles MeasurementCM.Closed
+    Private Sub MeasurementCM_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MeasurementCM.Closed, MeasurementCM.VisibleChanged
 
         'RESET LOGOFF TIME        
         IdleTimer.Enabled = False

@@ -159,7 +159,7 @@ Partial Public Class ReviewFrm
     ''' The item-to-column pairing here must match the Opening handler. Items 14 to 16 map to Tag,
     ''' Operator and Location, not to the column declaration order.
     ''' </summary>
-    Private Sub ReviewCM_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles ReviewCM.Closed
+    Private Sub ReviewCM_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReviewCM.Closed, ReviewCM.VisibleChanged
         If TSMItem1.Checked Then
             DGVSampleName.Visible = True
         Else

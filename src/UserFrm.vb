@@ -497,7 +497,7 @@ Public Class UserFrm
         Me.Close()
     End Sub
 
-    Private Sub UserCM_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles UserCM.Closed
+    Private Sub UserCM_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles UserCM.Closed, UserCM.VisibleChanged
         If Me.TSMItem1.Checked = True Then
             Me.UsrOperatorDataGridViewCheckBoxColumn.Visible = True
         Else

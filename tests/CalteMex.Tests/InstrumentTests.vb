@@ -82,4 +82,18 @@ Public Class InstrumentTests
             End Sub)
         Assert.True(dark > 20, dark & " dark pixels in the serial number cell")
     End Sub
+    <Fact>
+    Public Sub ColumnChooserItemClickedWithTheMouseHidesItsColumn()
+        Dim shown As Boolean = True
+        Run(Sub()
+                AddProfile("POL-1", "SAC-i", "/dev/ttyS0")
+                OpenAsAdministrator(Of CalteMex.InstrumentFrm)(Function(m) m.InstruBtn, Sub(f)
+                                        f.InstrumentCM.Show(f.DataGridView3, New Point(20, 40))
+                                        f.TSMItem2.PerformClick()
+                                        GetType(ToolStripItem).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TSMItem2, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                                        shown = f.ProdSrNoDataGridViewTextBoxColumn.Visible
+                                    End Sub)
+            End Sub)
+        Assert.False(shown)
+    End Sub
 End Class
