@@ -106,9 +106,12 @@ Partial Public Class AuditFrm
             PrintPreviewDialog1.ShowDialog()
 
         End If
-        'log event
-        EventsTrailTableAdapter1.Insert(OperatorName, "Audit trail printed", Now, "")
 
+    End Sub
+
+    Private Sub PrintDoc1_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDoc1.EndPrint
+        'log event once the report went to the printer, not for the preview
+        If Not PrintDoc1.PrintController.IsPreview Then EventsTrailTableAdapter1.Insert(OperatorName, "Audit trail printed", Now, "")
     End Sub
 
     Private Sub PrintDoc1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDoc1.PrintPage
@@ -182,10 +185,14 @@ Partial Public Class AuditFrm
 
         ' The logo is centred vertically on the top margin line.
         e.Graphics.DrawImage(bmp, New Drawing.Point(e.MarginBounds.Left, CInt(y - (bmp.Height / 2))))
+        bmp.Dispose()
+        bmp = Nothing
         On Error Resume Next
         bmp = Image.FromFile("PrnSoftLogo.jpg")
         On Error Resume Next
         e.Graphics.DrawImageUnscaled(bmp, New Drawing.Point(e.MarginBounds.Right - bmp.Width, CInt(y - (bmp.Height / 2))))
+        bmp.Dispose()
+        On Error GoTo 0
 
         y = y + font_height
 
@@ -328,6 +335,7 @@ Partial Public Class AuditFrm
         If y > (e.MarginBounds.Bottom - (font_height * 2)) Then
             MsgBox("Print page set is small or landscape. Please change .. .", MsgBoxStyle.Exclamation, "Printing error")
             e.Cancel = True
+            AuditIndex = 0
             Exit Sub
         End If
 
@@ -364,6 +372,11 @@ Partial Public Class AuditFrm
         LogoutChild = True
         AutoLogoutChild = False
         Me.Close()
+    End Sub
+
+    Private Sub AuditFrm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Stopping the timer keeps a later Tick from changing the logout flags of the next screen.
+        IdleTimer.Enabled = False
     End Sub
 
 End Class

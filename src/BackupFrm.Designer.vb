@@ -302,7 +302,7 @@ Partial Class BackupFrm
         Me.AutobackupPathTB.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AutobackupPathTB.Location = New System.Drawing.Point(257, 84)
         Me.AutobackupPathTB.Margin = New System.Windows.Forms.Padding(5)
-        Me.AutobackupPathTB.MaxLength = 3
+        Me.AutobackupPathTB.MaxLength = 100
         Me.AutobackupPathTB.Name = "AutobackupPathTB"
         Me.AutobackupPathTB.Size = New System.Drawing.Size(360, 27)
         Me.AutobackupPathTB.TabIndex = 9

@@ -13,12 +13,12 @@ Public Class BackupFrm
             IdleTimer.Enabled = True
             If Trim$(Me.BackupPathTBox.Text) = "" Then
                 ' Relative names resolve against the working directory, so an empty path leaves
-                ' the backup next to Data.mdb. The name looks like "Data 240307 0205PM.bak"; a
+                ' the backup next to Data.mdb. The name looks like "Data 240307 1405.bak"; a
                 ' second backup in the same minute hits an existing file and goes to the failure
                 ' branch.
-                My.Computer.FileSystem.CopyFile("Data.mdb", "Data" & Format(Now, " yyMMdd hhmmtt") & ".bak")
+                My.Computer.FileSystem.CopyFile("Data.mdb", "Data" & Format(Now, " yyMMdd HHmm") & ".bak")
             Else
-                My.Computer.FileSystem.CopyFile("Data.mdb", Me.BackupPathTBox.Text & "\" & "Data" & Format(Now, " yyMMdd hhmmtt") & ".bak")
+                My.Computer.FileSystem.CopyFile("Data.mdb", Me.BackupPathTBox.Text & "\" & "Data" & Format(Now, " yyMMdd HHmm") & ".bak")
             End If
             MsgBox("Backup created successfully !!", MsgBoxStyle.Information, "Backup Created")
             EventsTrailTableAdapter1.Insert(OperatorName, "Backup created", Now, "")
@@ -166,6 +166,14 @@ Public Class BackupFrm
         End If
     End Sub
 
+    Private Sub AutobackupPathTB_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles AutobackupPathTB.Validating
+        ' A typed folder is saved as one picked with Browse is.
+        If Not String.Equals(strBackupPath, Me.AutobackupPathTB.Text) Then
+            strBackupPath = Me.AutobackupPathTB.Text
+            SettingsTableAdapter1.Insert(iAutoBackupTime, strBackupPath, dtBackupDate)
+        End If
+    End Sub
+
     Private Sub Logout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Logout.Click
         'Set flags so as to inform parent that it is a manual logout, not one done by exiting
         LogoutChild = True
@@ -198,7 +206,13 @@ Public Class BackupFrm
                 End If
             End If
         Catch
+            MsgBox("Auto backup time not saved !!", MsgBoxStyle.Critical, "Settings error")
         End Try
+    End Sub
+
+    Private Sub BackupFrm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Stopping the timer keeps a later Tick from changing the logout flags of the next screen.
+        IdleTimer.Enabled = False
     End Sub
 
 End Class '-------End Backup Class-------

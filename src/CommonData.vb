@@ -1,6 +1,7 @@
 Option Compare Text
 Option Explicit On
 
+Imports System.Security.Cryptography
 
 Public Class CommonData
 
@@ -65,10 +66,36 @@ Public Class CommonData
     Public Shared Function FixNullDate(ByVal dbvalue As Object) As Date
         If dbvalue Is DBNull.Value Then
             ' DBNull dates fall back to this fixed default instead of failing.
-            Return "#01/01/2000 00:00:00 PM#"
+            Return #1/1/2000#
         Else
             Return CType(dbvalue, Date)
         End If
+    End Function
+    '============================================================================================
+    ''' <summary>
+    ''' A password is stored as its salted PBKDF2 key, "salt:key" in Base64, never as itself.
+    ''' </summary>
+    Public Shared Function PasswordHash(ByVal password As String) As String
+        Dim Salt(11) As Byte
+        Using Rng As New RNGCryptoServiceProvider
+            Rng.GetBytes(Salt)
+        End Using
+        Return Convert.ToBase64String(Salt) & ":" & PasswordKey(password, Salt)
+    End Function
+    '============================================================================================
+    Public Shared Function PasswordMatches(ByVal stored As String, ByVal password As String) As Boolean
+        Try
+            Return String.Equals(PasswordKey(password, Convert.FromBase64String(stored.Split(":"c)(0))), stored.Split(":"c)(1))
+        Catch
+            ' A row saved before passwords were hashed holds the password itself.
+            Return String.Equals(stored, password)
+        End Try
+    End Function
+    '============================================================================================
+    Private Shared Function PasswordKey(ByVal password As String, ByVal salt() As Byte) As String
+        Using Pbkdf2 As New Rfc2898DeriveBytes(password, salt, 10000, HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(Pbkdf2.GetBytes(24))
+        End Using
     End Function
     '============================================================================================
 

@@ -241,7 +241,7 @@ Partial Public Class InstrumentFrm
             End If
 
         Catch
-
+            MsgBox("Instrument data corrupt .. .", vbOKOnly, "Critical error")
         End Try
 
     End Sub

@@ -25,7 +25,7 @@ Partial Public Class Measurements
             Dim PolString As String
             Dim WavelengthString As String
             Dim TubeLengthString As String
-            Dim ReadingDT As Date
+            Dim ReadingDT As Date = Now()
             Dim StartPosition As Short
             Dim EndPosition As Short
             Dim ScaleUsedString As String
@@ -67,6 +67,8 @@ Partial Public Class Measurements
                     SelPurity.Tag = ReadingLbl.Text
                     Exit Sub
                 End If
+                ' A message cut short before its last field is dropped: its values cannot be walked.
+                If UBound(Split(RawDataRead, ",")) < 14 Then Exit Sub
                 ' Skips the first field and moves to the second comma. The position found above is
                 ' the starting point for this search.
                 StartPosition = InStr(StartPosition + 1, RawDataRead, ",", CompareMethod.Text)
@@ -77,8 +79,8 @@ Partial Public Class Measurements
                 StartPosition = StartPosition + 1
                 EndPosition = InStr(StartPosition, RawDataRead, ",", CompareMethod.Text)
 
-                ' The time stamp and the date and time labels are set only when the third field is
-                ' exactly four characters long. Both use the PC clock, not a value from the
+                ' The date and time labels are set only when the third field is exactly four
+                ' characters long. The time stamp is the PC clock either way, not a value from the
                 ' message.
                 If EndPosition = StartPosition + 4 Then
                     ReadingDT = Now()
@@ -98,8 +100,6 @@ Partial Public Class Measurements
                 EndPosition = InStr(StartPosition, RawDataRead, "=", CompareMethod.Text)
 
                 StartPosition = EndPosition + 1 '6 -0.0000
-                ' If the "=" or "," is not found, InStr returns 0, and Mid then gets a negative
-                ' length and throws ArgumentException.
                 EndPosition = InStr(StartPosition, RawDataRead, ",", CompareMethod.Text)
                 ' Mid does not trim, so a field " -0.0000," becomes the tag " -0.0000°" with its
                 ' leading space.
@@ -234,7 +234,7 @@ Partial Public Class Measurements
                 If StartPosition <> 0 Then
                     ' When "Time=" is present this replaces the date just parsed with the PC
                     ' clock. The instrument date is kept only when "Time=" is absent, and then the
-                    ' date and time labels are not updated.
+                    ' date and time labels are not updated. With neither, the PC clock stands.
                     ReadingDT = Now()
                     ReadingDate.Text = Format(ReadingDT, "dd MMM yyyy")
                     ReadingTime.Text = Format(ReadingDT, "HH:mm:ss")
@@ -252,14 +252,14 @@ Partial Public Class Measurements
                 ' "Scale=ISS[x]," gives "ISS", which the comparisons below require.
                 tmp = InStr(StartPosition, RawDataRead, "[", CompareMethod.Text)
                 If tmp <> 0 And tmp < EndPosition Then EndPosition = tmp
-                ScaleUsedString = Mid(RawDataRead, StartPosition, EndPosition - StartPosition)
+                If EndPosition <> 0 Then ScaleUsedString = Mid(RawDataRead, StartPosition, EndPosition - StartPosition) Else ScaleUsedString = ""
 
                 StartPosition = InStr(1, RawDataRead, "Result=", CompareMethod.Text)
 
                 StartPosition = StartPosition + 7 '0.00,
                 EndPosition = InStr(StartPosition, RawDataRead, ",", CompareMethod.Text)
-                ' A missing closing comma gives an empty value instead of an exception. This guard
-                ' is not applied to the scale names.
+                ' A missing closing comma gives an empty value instead of an exception, as it does
+                ' for the scale names.
                 If EndPosition <> 0 Then
                     ReadingString = Mid(RawDataRead, StartPosition, EndPosition - StartPosition) '0.00
                 Else
@@ -271,7 +271,7 @@ Partial Public Class Measurements
                 EndPosition = InStr(StartPosition, RawDataRead, ",", CompareMethod.Text) 'A.R.,
                 tmp = InStr(StartPosition, RawDataRead, "[", CompareMethod.Text)
                 If tmp <> 0 And tmp < EndPosition Then EndPosition = tmp
-                Scale2String = Mid(RawDataRead, StartPosition, EndPosition - StartPosition)
+                If EndPosition <> 0 Then Scale2String = Mid(RawDataRead, StartPosition, EndPosition - StartPosition) Else Scale2String = ""
 
                 StartPosition = InStr(1, RawDataRead, "Result2=", CompareMethod.Text)
                 StartPosition = StartPosition + 8 ' 0.0, 
@@ -384,10 +384,10 @@ Partial Public Class Measurements
                 If InputString = "CONC." Then
                     SelConc.Tag = InputDataString
                 ElseIf InputString = "S.R." Then
-                    ' The specific rotation input must contain "deg". Without it StartPosition is
-                    ' 0, Mid gets length -1 and throws. Example: "12.3deg" becomes tag "12.3°".
+                    ' The specific rotation input ends in "deg", which is cut off. Example:
+                    ' "12.3deg" becomes tag "12.3°".
                     StartPosition = InStr(1, InputDataString, "deg", CompareMethod.Text)
-                    InputDataString = Mid(InputDataString, 1, StartPosition - 1)
+                    If StartPosition <> 0 Then InputDataString = Mid(InputDataString, 1, StartPosition - 1)
                     SelSpecRot.Tag = InputDataString & "°"
                 End If
 

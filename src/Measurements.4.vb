@@ -554,8 +554,6 @@ Partial Public Class Measurements
 
         PrintDialog1.UseEXDialog = True
 
-        ' The audit entry after this block is written on every click, whether or not the dialog
-        ' returns OK.
         If PrintDialog1.ShowDialog = DialogResult.OK Then
             ' This is the name shown for the job in the print queue.
             PrintDoc1.DocumentName = "CalteMex"
@@ -569,9 +567,11 @@ Partial Public Class Measurements
             PrintPreviewDialog1.ShowDialog()
 
         End If
+    End Sub
 
-        'AUDIT TRAIL
-        EventsTrailTableAdapter1.Insert(CommonData.OperatorName, "Measurement report printed", Now, "")
+    Private Sub PrintDoc1_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDoc1.EndPrint
+        'AUDIT TRAIL, ONCE THE REPORT WENT TO THE PRINTER, NOT FOR THE PREVIEW
+        If Not PrintDoc1.PrintController.IsPreview Then EventsTrailTableAdapter1.Insert(CommonData.OperatorName, "Measurement report printed", Now, "")
     End Sub
 
     Private Sub DataDGV_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataDGV.MouseClick

@@ -49,8 +49,8 @@ Partial Public Class Measurements
             YPos = TopMargin
             strFormat.Alignment = StringAlignment.Near
             fonts = New Font("Book Antiqua", 12, FontStyle.Regular)
-            ' A missing or unreadable logo file does not stop the page. From here on, errors for
-            ' the rest of this procedure are skipped and execution carries on with the next line.
+            ' A missing or unreadable logo file does not stop the page: up to the second logo,
+            ' errors are skipped and execution carries on with the next line.
             On Error Resume Next
             ImagePath = "PrnCoLogo.jpg"
             img = Image.FromFile(ImagePath)
@@ -58,6 +58,8 @@ Partial Public Class Measurements
             ' The logo is centred on the top margin line, so half of its height sits above the
             ' margin.
             e.Graphics.DrawImage(img, New Point(e.MarginBounds.Left, CInt(YPos - img.Height / 2)))
+            img.Dispose()
+            img = Nothing
             On Error Resume Next
             ImagePath = "PrnSoftLogo.jpg"
             img = Image.FromFile(ImagePath)
@@ -65,6 +67,8 @@ Partial Public Class Measurements
             ' Right-aligned: the image's left edge is placed one image width in from the right
             ' margin.
             e.Graphics.DrawImageUnscaled(img, New Point(e.MarginBounds.Right - img.Width, CInt(YPos - img.Height / 2)))
+            img.Dispose()
+            On Error GoTo 0
             ' Two lines of space clear the logos before the title.
             YPos += LineHt * 2
             '
@@ -179,6 +183,7 @@ Partial Public Class Measurements
                 ' Cancel aborts the whole print job, not just this page, so pages already sent
                 ' stay printed and the remaining rows are not printed.
                 e.Cancel = True
+                PageIndex = 1
                 Exit Sub
             End If
             '

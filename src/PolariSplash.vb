@@ -75,7 +75,7 @@ Public NotInheritable Class PolariSplash
         Try
             For LoginSearchIndex = 0 To (TableUserInfo.Rows.Count - 1)
                 If TableUserInfo.Rows(LoginSearchIndex).Item(TableUserInfo.UsrNameColumn.Ordinal) = UsernameEntry.Text Then
-                    If TableUserInfo.Rows(LoginSearchIndex).Item(TableUserInfo.UsrPasswordColumn.Ordinal) = PasswordEntry.Text Then
+                    If PasswordMatches(TableUserInfo.Rows(LoginSearchIndex).Item(TableUserInfo.UsrPasswordColumn.Ordinal), PasswordEntry.Text) Then
                         OperatorName = TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UsrNameColumn.Ordinal)
                         OperatorFullName = TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UserFullNameColumn.Ordinal)
                         OperatorLocation = TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UserLocationColumn.Ordinal)
@@ -186,7 +186,7 @@ Public NotInheritable Class PolariSplash
                         If ForgotPasswordBtn.Checked = True Then
                             If InputBox("Answer the following -" & vbNewLine & TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UserHintColumn.Ordinal), "Reset forgotten password") = TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UserAnswerColumn.Ordinal) Then
                                 Dim ResetPassword As String = NewResetPassword()
-                                TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UsrPasswordColumn.Ordinal) = ResetPassword
+                                TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UsrPasswordColumn.Ordinal) = PasswordHash(ResetPassword)
                                 MsgBox("Password for " & UsernameEntry.Text & " reset to " & ResetPassword & ". Change it immediately", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Password reset")
                                 EventsTrailTableAdapter1.Insert(UsernameEntry.Text, "Password reset", Now, "")
                                 TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UserChangePasswordColumn.Ordinal) = True
@@ -210,7 +210,7 @@ Public NotInheritable Class PolariSplash
                             MsgBox("Maximum number of unsuccessful attempts exceeded..  Login disabled !! Contact Administrator", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Password reset")
                             UsernameEntry.Text = ""
                             PasswordEntry.Text = ""
-                            EventsTrailTableAdapter1.Insert(UsernameEntry.Text, "Too many unsuccessful attempts", Now, "")
+                            EventsTrailTableAdapter1.Insert(TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UsrNameColumn.Ordinal), "Too many unsuccessful attempts", Now, "")
                             LoginRetry = 0
                             Exit Sub
                         End If
@@ -269,9 +269,9 @@ Public NotInheritable Class PolariSplash
         ''**************** Perform auto backup
         Try
             If Trim(strBackupPath) = "" Then
-                My.Computer.FileSystem.CopyFile("Data.mdb", "Data" & Format(Now, " yyMMdd hhmmtt") & ".bak")
+                My.Computer.FileSystem.CopyFile("Data.mdb", "Data" & Format(Now, " yyMMdd HHmm") & ".bak")
             Else
-                My.Computer.FileSystem.CopyFile("Data.mdb", strBackupPath & "\" & "Data" & Format(Now, " yyMMdd hhmmtt") & ".bak")
+                My.Computer.FileSystem.CopyFile("Data.mdb", strBackupPath & "\" & "Data" & Format(Now, " yyMMdd HHmm") & ".bak")
             End If
             dtBackupDate = Now
             SettingsTableAdapter1.Insert(CShort(iAutoBackupTime), strBackupPath, dtBackupDate)

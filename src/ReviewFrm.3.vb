@@ -16,8 +16,7 @@ Partial Public Class ReviewFrm
         ' A new Timer is created on each load. Because the field is WithEvents, assigning it moves
         ' the IdleTimer_Tick handler onto the new instance.
         IdleTimer = New System.Windows.Forms.Timer
-        ' The empty Catch means any exception stops the remaining list fills and text resets
-        ' without showing a message.
+        ' Any exception stops the remaining list fills and text resets, with a message.
         Try
             ' Disabling and re-enabling restarts the countdown, so the idle period counts from
             ' this point. Each button handler repeats this sequence to reset the timeout.
@@ -151,6 +150,7 @@ Partial Public Class ReviewFrm
             SearchTag.Text = ""
             SearchSampleCBox.Text = ""
         Catch
+            MsgBox("Error while loading the search lists", MsgBoxStyle.Critical, "Database error")
         End Try
     End Sub
 
@@ -339,35 +339,39 @@ Partial Public Class ReviewFrm
     Private Sub AcceptBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcceptBtn.Click
         Dim i As Integer
         Dim dr As CalteMex.DataSet2.MeasurementsRow
-        IdleTimer.Enabled = False
-        IdleTimer.Interval = iLogOffTime * 60000
-        IdleTimer.Enabled = True
-        ' Refilling first lets FindByRecordID search the currently stored rows rather than a copy
-        ' from an earlier fill.
-        MeasurementTableAdapter1.Fill(MeasurementsTable1)
-        dr = MeasurementsTable1.NewMeasurementsRow
-        Dim RecordNo As Long = 1
-        ' The loop is 1-based, so every row access uses i - 1.
-        For i = 1 To ReviewDGV.Rows.Count
-            If ReviewDGV.Rows(i - 1).Selected = True Then
-                ' The record ID comes from the DGVSrNo cell text. Text that Val cannot read as a
-                ' number gives 0.
-                RecordNo = Val(ReviewDGV.Item("DGVSrNo", i - 1).Value)
-                dr = MeasurementsTable1.FindByRecordID(RecordNo)
-                ' A selected row whose ID is not found in the table is skipped without a message.
-                If Not dr Is Nothing Then
-                    dr.Acceptance = "Accepted"
-                    ' The stored row is written before the grid cell and the audit trail change,
-                    ' so both reflect a saved value. Exceptions are not caught in this method.
-                    MeasurementTableAdapter1.Update(dr)
-                    ReviewDGV.Item("DGVAccept", i - 1).Value = "Accepted"
-                    EventsTrailTableAdapter1.Insert(OperatorName, "Reading " & ReviewDGV.Item("DGVSrNo", i - 1).Value & " accepted", Now, "")
-                    ' Only the first selected row with a matching record is changed. The loop
-                    ' stops there even when more rows are selected.
-                    Exit For
+        Try
+            IdleTimer.Enabled = False
+            IdleTimer.Interval = iLogOffTime * 60000
+            IdleTimer.Enabled = True
+            ' Refilling first lets FindByRecordID search the currently stored rows rather than a copy
+            ' from an earlier fill.
+            MeasurementTableAdapter1.Fill(MeasurementsTable1)
+            dr = MeasurementsTable1.NewMeasurementsRow
+            Dim RecordNo As Long = 1
+            ' The loop is 1-based, so every row access uses i - 1.
+            For i = 1 To ReviewDGV.Rows.Count
+                If ReviewDGV.Rows(i - 1).Selected = True Then
+                    ' The record ID comes from the DGVSrNo cell text. Text that Val cannot read as a
+                    ' number gives 0.
+                    RecordNo = Val(ReviewDGV.Item("DGVSrNo", i - 1).Value)
+                    dr = MeasurementsTable1.FindByRecordID(RecordNo)
+                    ' A selected row whose ID is not found in the table is skipped without a message.
+                    If Not dr Is Nothing Then
+                        dr.Acceptance = "Accepted"
+                        ' The stored row is written before the grid cell and the audit trail change,
+                        ' so both reflect a saved value.
+                        MeasurementTableAdapter1.Update(dr)
+                        ReviewDGV.Item("DGVAccept", i - 1).Value = "Accepted"
+                        EventsTrailTableAdapter1.Insert(OperatorName, "Reading " & ReviewDGV.Item("DGVSrNo", i - 1).Value & " accepted", Now, "")
+                        ' Only the first selected row with a matching record is changed. The loop
+                        ' stops there even when more rows are selected.
+                        Exit For
+                    End If
                 End If
-            End If
-        Next
+            Next
+        Catch ex As Exception
+            MsgBox("Error: " + ex.Message, MsgBoxStyle.Critical, "Database error")
+        End Try
     End Sub
 
     Private Sub RejectBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RejectBtn.Click
@@ -389,11 +393,10 @@ Partial Public Class ReviewFrm
                     dr = MeasurementsTable1.FindByRecordID(RecordNo)
                     If Not dr Is Nothing Then
                         dr.Acceptance = "Rejected"
-                        ' Here the grid cell changes before Update. If Update throws, the catch
-                        ' shows the error, the cell still reads Rejected and no trail entry is
-                        ' written.
-                        ReviewDGV.Item("DGVAccept", i - 1).Value = "Rejected"
+                        ' The stored row is written before the grid cell and the audit trail
+                        ' change, so both reflect a saved value.
                         MeasurementTableAdapter1.Update(dr)
+                        ReviewDGV.Item("DGVAccept", i - 1).Value = "Rejected"
                         EventsTrailTableAdapter1.Insert(OperatorName, "Reading " & ReviewDGV.Item("DGVSrNo", i - 1).Value & " rejected", Now, "")
                         ' Only the first selected row with a matching record is changed. The loop
                         ' stops there even when more rows are selected.
@@ -481,9 +484,11 @@ Partial Public Class ReviewFrm
                 ReviewIndex = 0
             End If
         End If
-        ' This entry is written after the dialogs whatever their result, including when the print
-        ' dialog or preview is cancelled.
-        EventsTrailTableAdapter1.Insert(OperatorName, "Reviewer report printed", Now, "")
+    End Sub
+
+    Private Sub PrintDoc1_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDoc1.EndPrint
+        ' The entry is written once the report went to the printer, not for the preview.
+        If Not PrintDoc1.PrintController.IsPreview Then EventsTrailTableAdapter1.Insert(OperatorName, "Reviewer report printed", Now, "")
     End Sub
 
 End Class

@@ -69,6 +69,9 @@ Partial Public Class ReviewFrm
         PrintSoftLogo = Image.FromFile("PrnSoftLogo.jpg")
         On Error Resume Next
         e.Graphics.DrawImageUnscaled(PrintSoftLogo, New Point(e.MarginBounds.Right - PrintSoftLogo.Width, raster - PrintSoftLogo.Height / 2))
+        ReportLogo.Dispose()
+        PrintSoftLogo.Dispose()
+        On Error GoTo 0
 
         raster += lineheight
         '---------------------------------------------------------------------------------------------------------------
@@ -165,9 +168,9 @@ Partial Public Class ReviewFrm
 
                         If ReviewDGV.Columns(Xcol).HeaderText = "Date Time" Then
 
-                            Dim TextWidth As SizeF = e.Graphics.MeasureString(CStr(Format(ReviewDGV.Item(Xcol, Ycol).Value, "dd/MM/yyyy, HH:mm:ss")), testFont)
+                            Dim TextWidth As SizeF = e.Graphics.MeasureString(CStr(Format(ReviewDGV.Item(Xcol, Ycol).Value, "dd/MM/yy HH:mm:ss")), testFont)
                             TextWidthLine = CInt(TextWidth.Width)
-                            If e.MarginBounds.Width / Columns < TextWidthLine Then TextHeight = lineheight * 2
+                            If e.MarginBounds.Width * 2 / Columns < TextWidthLine Then TextHeight = lineheight * 2
 
                             e.Graphics.DrawString(CStr(Format(ReviewDGV.Item(Xcol, Ycol).Value, "dd/MM/yy HH:mm:ss")), testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, raster, e.MarginBounds.Width * 2 / Columns, TextHeight), sf)
                             Xline += 1
@@ -216,6 +219,7 @@ Partial Public Class ReviewFrm
             ' into that band, the page is cancelled instead of overprinted.
             MsgBox("Print page set is small or landscape. Please change .. .", MsgBoxStyle.Exclamation, "Printing error")
             e.Cancel = True
+            ReviewIndex = 0
             Exit Sub
         End If
         ' The footer is anchored to the bottom margin, not to where the table ended.
@@ -243,7 +247,7 @@ Partial Public Class ReviewFrm
 
         e.Graphics.DrawString("Approved by : ________________", testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, raster, e.MarginBounds.Width, testFont.GetHeight(e.Graphics)), sf)
 
-        If ReviewIndex < ReviewDGV.Rows.Count - 1 Then
+        If ReviewIndex < ReviewDGV.Rows.Count Then
             PageIndexReview = PageIndexReview + 1
             e.HasMorePages = True
         Else
@@ -266,8 +270,10 @@ Partial Public Class ReviewFrm
             PrintPreviewDialog1.Document = PrintDoc2
             PrintPreviewDialog1.ShowDialog()
         End If
+    End Sub
 
-        ' The audit entry is written once the dialogs close, whether or not anything was printed.
-        EventsTrailTableAdapter1.Insert(CommonData.OperatorName, "Review single page report printed", Now, "")
+    Private Sub PrintDoc2_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDoc2.EndPrint
+        ' The audit entry is written once the report went to the printer, not for the preview.
+        If Not PrintDoc2.PrintController.IsPreview Then EventsTrailTableAdapter1.Insert(CommonData.OperatorName, "Review single page report printed", Now, "")
     End Sub
 End Class

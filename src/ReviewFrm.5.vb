@@ -51,11 +51,14 @@ Partial Public Class ReviewFrm
             ' The logo is centred on the top margin line, so half of it sits in the margin. An 80
             ' px logo with a 100 top margin is drawn from y = 60.
             e.Graphics.DrawImage(PageImage, New Point(e.MarginBounds.Left, (CurY - PageImage.Height / 2)))
+            PageImage.Dispose()
+            PageImage = Nothing
             On Error Resume Next
             PageImage = System.Drawing.Image.FromFile("PrnSoftLogo.jpg")
             On Error Resume Next
             ' Subtracting the width puts the right edge of this logo on the right margin.
             e.Graphics.DrawImageUnscaled(PageImage, New Point(e.MarginBounds.Right - PageImage.Width, (CurY - PageImage.Height / 2)))
+            PageImage.Dispose()
             CurY += LineSPC * 2
             StrFMT.Alignment = StringAlignment.Near
             PrintFont = New Font("Book Antiqua", 24, FontStyle.Bold)

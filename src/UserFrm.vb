@@ -111,7 +111,7 @@ Public Class UserFrm
                     MsgBox("Password too small. Please change .. .", 48 + 0, "Invalid data")
                     Exit Sub
                 End If
-                If Not UserPasswordTBox.Text = UserConfirmPasswordTBox.Text Then
+                If Not String.Equals(UserPasswordTBox.Text, UserConfirmPasswordTBox.Text) Then
                     MsgBox("Password confirmation failed. Please change .. .", 48 + 0, "Invalid data")
                     Exit Sub
                 End If
@@ -127,9 +127,8 @@ Public Class UserFrm
                 End If
                 myRegExp = Nothing
 
-                UserTable1(iPointer)(UserTable1.UsrPasswordColumn.Ordinal) = Me.UserPasswordTBox.Text
+                UserTable1(iPointer)(UserTable1.UsrPasswordColumn.Ordinal) = PasswordHash(Me.UserPasswordTBox.Text)
                 UserTable1(iPointer)(UserTable1.UsrPasswordChangeColumn.Ordinal) = Now()
-                EventsTrailTableAdapter1.Insert(OperatorName, "Password changed", Now(), "For " & Me.UserNameCBox.Text)
             End If
 
             If Me.PasswordResetHintTBox.Text = "" Then
@@ -152,7 +151,7 @@ Public Class UserFrm
                 Else
                     iTemp = 0
                     For i = 0 To UserTable1.Rows.Count - 1
-                        If FixDBNullBoo(UserTable1(i)(UserTable1.UsrAdminColumn.Ordinal)) = True Then
+                        If i <> iPointer AndAlso FixDBNullBoo(UserTable1(i)(UserTable1.UsrAdminColumn.Ordinal)) = True Then
                             iTemp = iTemp + 1
                         End If
                     Next
@@ -166,6 +165,9 @@ Public Class UserFrm
                         Exit Sub
                     End If
                 End If
+            End If
+            If Not Me.UserPasswordTBox.Text = "" Then
+                EventsTrailTableAdapter1.Insert(OperatorName, "Password changed", Now(), "For " & Me.UserNameCBox.Text)
             End If
             If ClearAtemptsCB.Enabled = True Then
                 If ClearAtemptsCB.Checked = True Then
@@ -218,10 +220,10 @@ Public Class UserFrm
                 UserTable1(iPointer)(UserTable1.UserLogoutTimeColumn.Ordinal) = Me.AutoLogoutTimeTBox.Text
                 EventsTrailTableAdapter1.Insert(OperatorName, "Auto logout time changed", Now(), "For " & Me.UserNameCBox.Text)
             End If
+            UserInfoTableAdapter1.Update(UserTable1)
             ForceUpdate = False
             MsgBox("User Data saved !", 64 + 0, "Data Saved")
             EventsTrailTableAdapter1.Insert(OperatorName, "User data saved", Now(), "For " & Me.UserNameCBox.Text)
-            UserInfoTableAdapter1.Update(UserTable1)
             Me.UserDGV.DataSource = Me.UserTable1
         Catch
             MsgBox("Error while saving user data .. .", 16 + 0, "Critical error")
@@ -268,7 +270,7 @@ Public Class UserFrm
                 MsgBox("Password too small. Please change .. .", 48 + 0, "Invalid data")
                 Exit Sub
             End If
-            If Not (UserPasswordTBox.Text) = (UserConfirmPasswordTBox.Text) Then
+            If Not String.Equals(UserPasswordTBox.Text, UserConfirmPasswordTBox.Text) Then
                 MsgBox("Password confirmation failed. Please change .. .", 48 + 0, "Invalid data")
                 Exit Sub
             End If
@@ -295,7 +297,7 @@ Public Class UserFrm
             End If
             UserARow = UserTable1.NewUserInfoRow
             UserARow(UserTable1.UsrNameColumn.Ordinal) = Trim(Me.UserNameCBox.Text)
-            UserARow(UserTable1.UsrPasswordColumn.Ordinal) = Me.UserPasswordTBox.Text
+            UserARow(UserTable1.UsrPasswordColumn.Ordinal) = PasswordHash(Me.UserPasswordTBox.Text)
             If OperatorCB.Checked = True Then
                 UserARow(UserTable1.UsrOperatorColumn.Ordinal) = True
             Else

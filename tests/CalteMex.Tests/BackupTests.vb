@@ -1,7 +1,15 @@
-Imports System.Text.RegularExpressions
+Imports System.Reflection
 
 Public Class BackupTests
     Inherits ProgramTest
+
+    ''' <summary>Types text into box key by key, as a person does at the keyboard.</summary>
+    Private Shared Sub TypeInto(ByVal box As TextBox, ByVal text As String)
+        Dim wndProc As MethodInfo = GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each c As Char In text
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
 
     <Fact>
     Public Sub BackupWritesADatedCopyAndRestoreBringsBackTheNewest()
@@ -20,7 +28,7 @@ Public Class BackupTests
                                         f.RestoreBtn.PerformClick()
                                     End Sub)
                 Dim backup As String = Path.GetFileName(Directory.GetFiles("bk").Single())
-                Assert.Matches("^Data \d{6} \d{4}(AM|PM)\.bak$", backup)
+                Assert.Matches("^Data \d{6} \d{4}\.bak$", backup)
                 Assert.Contains("Backup restored successfully !!", Shown)
                 Assert.Single(Directory.GetFiles(".", "Data *.old"))
                 Assert.Equal("Restored", Scalar("SELECT SampleName FROM Measurements"))
@@ -40,10 +48,14 @@ Public Class BackupTests
                                             f.AutobackupPathTB.Focus()
                                             intervals.Add(f.AutoBackupTimeTB.Text)
                                         Next
+                                        f.AutobackupPathTB.Text = ""
+                                        TypeInto(f.AutobackupPathTB, Path.GetFullPath("typed"))
+                                        f.AutoBackupTimeTB.Focus()
                                         f.FolderBrowser1.SelectedPath = Path.GetFullPath(".")
                                         f.BrowseAutobackup.PerformClick()
                                     End Sub)
-                Assert.Equal("1 999 30 30", Scalar("SELECT group_concat(AutoBackTime, ' ') FROM (SELECT AutoBackTime FROM Settings ORDER BY rowid LIMIT -1 OFFSET 1)"))
+                Assert.Equal("1 999 30 30 30", Scalar("SELECT group_concat(AutoBackTime, ' ') FROM (SELECT AutoBackTime FROM Settings ORDER BY rowid LIMIT -1 OFFSET 1)"))
+                Assert.Equal(Path.GetFullPath("typed"), Scalar("SELECT BackupPath FROM Settings ORDER BY rowid DESC LIMIT 1 OFFSET 1"))
                 Assert.Equal(Path.GetFullPath("."), Scalar("SELECT BackupPath FROM Settings ORDER BY rowid DESC LIMIT 1"))
                 Assert.Equal(1L, Events("Administrator settings changed"))
             End Sub)

@@ -24,6 +24,7 @@ Public Class ReportTests
                     AddProfile("POL-1", "AP-300", port)
                     AddUser("oper", "Oper#2024", True, False, False)
                     Login("oper", "Oper#2024")
+                    Answer("Cancel")
                     InForm(Of CalteMex.Measurements)(Sub(f)
                                                          f.SelectInstrument.SelectedIndex = 0
                                                          For Each sample As String In {"Sugar A", "Sugar B"}
@@ -34,6 +35,7 @@ Public Class ReportTests
                                                          SelectRows(f.DataDGV, 2)
                                                          f.SinglePrint.PerformClick()
                                                      End Sub)
+                    InForm(Of CalteMex.Measurements)(Sub(f) f.SinglePrint.PerformClick())
                     Preview(result, True)
                     InForm(Of CalteMex.Measurements)(Sub(f) f.Logout.PerformClick())
                     Forms.PageSelection.MeasurementBtn.PerformClick()
@@ -58,11 +60,13 @@ Public Class ReportTests
     <Fact>
     Public Sub ReviewerReportPrintsTheSelectedRowsInThePickedColumnsOverSeveralPages()
         Dim result As New Dictionary(Of String, Object)
+        Dim perPage As Integer = 0
         Run(Sub()
                 OpenReview(30)
                 InForm(Of CalteMex.ReviewFrm)(Sub(f)
                                                   f.SearchOperator.Text = "oper"
                                                   SelectRows(f.ReviewDGV, 30)
+                                                  AddHandler f.PrintDoc1.PrintPage, Sub(s, e) If perPage = 0 Then perPage = CInt(GetType(CalteMex.ReviewFrm).GetField("ReviewIndex", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
                                                   f.ReviewerPrint.PerformClick()
                                               End Sub)
                 InForm(Of CalteMex.PrintSelection)(Sub(f)
@@ -82,12 +86,25 @@ Public Class ReportTests
                                                   result("three rows") = PreviewPages(p)
                                                   p.Close()
                                               End Sub)
+                InForm(Of CalteMex.ReviewFrm)(Sub(f)
+                                                  Do While f.ReviewDGV.Rows.Count > perPage + 1
+                                                      f.ReviewDGV.Rows.RemoveAt(perPage + 1)
+                                                  Loop
+                                                  SelectRows(f.ReviewDGV, perPage + 1)
+                                                  f.ReviewerPrint.PerformClick()
+                                              End Sub)
+                InForm(Of CalteMex.PrintSelection)(Sub(f) f.OK_Button.PerformClick())
+                InForm(Of PrintPreviewDialog)(Sub(p)
+                                                  result("one row past a page") = PreviewPages(p)
+                                                  p.Close()
+                                              End Sub)
                 InForm(Of CalteMex.ReviewFrm)(Sub(f) f.Logout.PerformClick())
                 Forms.PageSelection.ReviewBtn.PerformClick()
-                Assert.Equal(2L, Events("Reviewer report printed"))
+                Assert.Equal(0L, Events("Reviewer report printed"))
             End Sub)
         Assert.True(result("pages") >= 3)
         Assert.Equal(1, result("three rows"))
+        Assert.Equal(2, result("one row past a page"))
     End Sub
 
     <Fact>
@@ -95,12 +112,14 @@ Public Class ReportTests
         Dim result As New Dictionary(Of String, Object)
         Run(Sub()
                 OpenReview(3)
+                Answer("Cancel")
                 InForm(Of CalteMex.ReviewFrm)(Sub(f)
                                                   f.SearchOperator.Text = "oper"
                                                   f.ReviewDGV.Rows(1).Selected = True
                                                   f.SinglePageReport.PerformClick()
                                               End Sub)
-                Preview(result)
+                InForm(Of CalteMex.ReviewFrm)(Sub(f) f.SinglePageReport.PerformClick())
+                Preview(result, True)
                 InForm(Of CalteMex.ReviewFrm)(Sub(f) f.Logout.PerformClick())
                 Forms.PageSelection.ReviewBtn.PerformClick()
                 Assert.Equal(1L, Events("Review single page report printed"))
@@ -117,11 +136,13 @@ Public Class ReportTests
                 Next
                 AddUser("revi", "Revi#2024", False, True, False)
                 Login("revi", "Revi#2024")
+                Answer("Cancel")
                 InForm(Of CalteMex.AuditFrm)(Sub(f)
                                                  SelectRows(f.DGVEvents, f.DGVEvents.Rows.Count)
                                                  f.AuditPrintBtn.PerformClick()
                                              End Sub)
-                Preview(result)
+                InForm(Of CalteMex.AuditFrm)(Sub(f) f.AuditPrintBtn.PerformClick())
+                Preview(result, True)
                 InForm(Of CalteMex.AuditFrm)(Sub(f) f.Logout.PerformClick())
                 Forms.PageSelection.AuditTrailBtn.PerformClick()
                 Assert.Equal(1L, Events("Audit trail printed"))

@@ -16,6 +16,13 @@ Public Class StartAndLoginTests
                 Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM Settings"))
                 Assert.Equal(2L, Scalar("SELECT AutoBackTime FROM Settings ORDER BY rowid DESC LIMIT 1"))
                 Assert.Equal(1L, Events("Auto Backup created"))
+                Forms.PolariSplash = Nothing
+
+                Directory.CreateDirectory("nulldate")
+                Execute("INSERT INTO Settings (AutoBackTime, BackupPath, LastBackup) VALUES (2, @p0, NULL)", Path.GetFullPath("nulldate"))
+                Forms.PolariSplash.Show()
+                Assert.Single(Directory.GetFiles("nulldate", "Data *.bak"))
+                Assert.Equal(2L, Events("Auto Backup created"))
             End Sub)
     End Sub
 
@@ -43,7 +50,7 @@ Public Class StartAndLoginTests
                 menu.UserBtn.PerformClick()
                 Assert.Contains("Password must contain atleast one special character", Shown)
                 Assert.Contains("User Data saved !", Shown)
-                Assert.Equal("Passw0rd#1", Scalar("SELECT UsrPassword FROM UserInfo WHERE UsrName = 'admin'"))
+                Assert.DoesNotContain("Passw0rd#1", CStr(Scalar("SELECT UsrPassword FROM UserInfo WHERE UsrName = 'admin'")))
                 Assert.Equal(False, Scalar("SELECT UserChangePassword FROM UserInfo WHERE UsrName = 'admin'") <> 0)
                 Assert.True(Forms.PolariSplash.Visible)
                 Assert.True(WaitFor(Function() Events("admin Logged out") = 1))
@@ -96,7 +103,7 @@ Public Class StartAndLoginTests
                 Login("oper", "forgotten")
                 Dim reset As String = Shown.Single(Function(s) s.StartsWith("Password for oper reset to "))
                 Dim password As String = reset.Substring(27, 8)
-                Assert.Equal(password, Scalar("SELECT UsrPassword FROM UserInfo WHERE UsrName = 'oper'"))
+                Assert.DoesNotContain(password, CStr(Scalar("SELECT UsrPassword FROM UserInfo WHERE UsrName = 'oper'")))
                 Assert.Equal(1L, Events("Password reset"))
 
                 Login("oper", password)

@@ -19,6 +19,7 @@ Public Class UserTests
                 OpenAsAdministrator(Of CalteMex.UserFrm)(Function(m) m.UserBtn, Sub(f) NewUser(f, "newop", "Newop#2024", "Newop#2024", "Pet?", "dog"))
                 Assert.Equal("1 0 0 1", Scalar("SELECT UsrOperator||' '||UsrReviewer||' '||UsrAdmin||' '||UserChangePassword FROM UserInfo WHERE UsrName = 'newop'"))
                 Assert.Equal(1L, Events("New user addition"))
+                Assert.DoesNotContain("Newop#2024", CStr(Scalar("SELECT UsrPassword FROM UserInfo WHERE UsrName = 'newop'")))
 
                 Login("newop", "Newop#2024")
                 Assert.Contains("Data needs to be updated for newop", Shown)
@@ -48,9 +49,17 @@ Public Class UserTests
     Public Sub SaveChangesAUsersDetailsEachAuditedAndClearsFailedAttempts()
         Run(Sub()
                 AddUser("oper", "Oper#2024", True, False, False)
+                AddUser("chief", "Chief#2024", False, False, True)
                 Execute("UPDATE UserInfo SET UsrFailedlAtempts = '6' WHERE UsrName = 'oper'")
                 OpenAsAdministrator(Of CalteMex.UserFrm)(Function(m) m.UserBtn, Sub(f)
                                         f.UserNameCBox.Text = "boss"
+                                        f.AdminCB.Checked = False
+                                        f.UserPasswordTBox.Text = "Boss#2025x"
+                                        f.UserConfirmPasswordTBox.Text = "Boss#2025x"
+                                        f.Button2.PerformClick()
+                                        Assert.Equal(True, Scalar("SELECT UsrAdmin FROM UserInfo WHERE UsrName = 'boss'") <> 0)
+                                        Execute("UPDATE UserInfo SET UsrAdmin = 0 WHERE UsrName <> 'chief'")
+                                        f.UserNameCBox.Text = "chief"
                                         f.AdminCB.Checked = False
                                         f.Button2.PerformClick()
                                         f.UserNameCBox.Text = "oper"
@@ -66,7 +75,9 @@ Public Class UserTests
                                         f.Button2.PerformClick()
                                     End Sub)
                 Assert.Contains("You have to login as another administrator to change the identity", Shown)
-                Assert.Equal(True, Scalar("SELECT UsrAdmin FROM UserInfo WHERE UsrName = 'boss'") <> 0)
+                Assert.Equal(0L, Events("Password changed"))
+                Assert.Contains("One administrator is mendatory. Please create another administrator", Shown)
+                Assert.Equal(True, Scalar("SELECT UsrAdmin FROM UserInfo WHERE UsrName = 'chief'") <> 0)
                 Assert.Equal("0 1 0 0 Ana Oper Lab 9 Town? Leon 30 10 5", Scalar("SELECT UsrOperator||' '||UsrReviewer||' '||UsrAdmin||' '||UsrFailedlAtempts||' '||UserFullName||' '||UserLocation||' '||UserHint||' '||UserAnswer||' '||UserPasswordExpiry||' '||UserMinimumChar||' '||UserLogoutTime FROM UserInfo WHERE UsrName = 'oper'"))
                 For Each name As String In {"Cleared failed attempts", "Full name changed", "Location detail changed", "Password reset question changed", "Password reset answer changed", "Password renewal time changed", "Minimum password char changed", "Auto logout time changed", "User data saved"}
                     Assert.Equal(1L, Events(name))
