@@ -85,7 +85,8 @@ Public Class CommonData
     '============================================================================================
     Public Shared Function PasswordMatches(ByVal stored As String, ByVal password As String) As Boolean
         Try
-            Return String.Equals(PasswordKey(password, Convert.FromBase64String(stored.Split(":"c)(0))), stored.Split(":"c)(1))
+            Dim Parts() As String = stored.Split(":"c)
+            Return String.Equals(PasswordKey(password, Convert.FromBase64String(Parts(0))), Parts(1))
         Catch
             ' A row saved before passwords were hashed holds the password itself.
             Return String.Equals(stored, password)

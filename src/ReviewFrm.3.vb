@@ -343,23 +343,24 @@ Partial Public Class ReviewFrm
             IdleTimer.Enabled = False
             IdleTimer.Interval = iLogOffTime * 60000
             IdleTimer.Enabled = True
-            ' Refilling first lets FindByRecordID search the currently stored rows rather than a copy
-            ' from an earlier fill.
+            ' Refilling first lets FindByRecordID search the currently stored rows rather than a
+            ' copy from an earlier fill.
             MeasurementTableAdapter1.Fill(MeasurementsTable1)
             dr = MeasurementsTable1.NewMeasurementsRow
             Dim RecordNo As Long = 1
             ' The loop is 1-based, so every row access uses i - 1.
             For i = 1 To ReviewDGV.Rows.Count
                 If ReviewDGV.Rows(i - 1).Selected = True Then
-                    ' The record ID comes from the DGVSrNo cell text. Text that Val cannot read as a
-                    ' number gives 0.
+                    ' The record ID comes from the DGVSrNo cell text. Text that Val cannot read as
+                    ' a number gives 0.
                     RecordNo = Val(ReviewDGV.Item("DGVSrNo", i - 1).Value)
                     dr = MeasurementsTable1.FindByRecordID(RecordNo)
-                    ' A selected row whose ID is not found in the table is skipped without a message.
+                    ' A selected row whose ID is not found in the table is skipped without a
+                    ' message.
                     If Not dr Is Nothing Then
                         dr.Acceptance = "Accepted"
-                        ' The stored row is written before the grid cell and the audit trail change,
-                        ' so both reflect a saved value.
+                        ' The stored row is written before the grid cell and the audit trail
+                        ' change, so both reflect a saved value.
                         MeasurementTableAdapter1.Update(dr)
                         ReviewDGV.Item("DGVAccept", i - 1).Value = "Accepted"
                         EventsTrailTableAdapter1.Insert(OperatorName, "Reading " & ReviewDGV.Item("DGVSrNo", i - 1).Value & " accepted", Now, "")

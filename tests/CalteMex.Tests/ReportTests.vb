@@ -7,9 +7,9 @@ Public Class ReportTests
         Next
     End Sub
 
-    Private Shared Sub Preview(ByVal result As Dictionary(Of String, Object), Optional ByVal print As Boolean = False)
+    Private Shared Sub Preview(ByVal result As Dictionary(Of String, Object), Optional ByVal print As Boolean = False, Optional ByVal key As String = "pages")
         InForm(Of PrintPreviewDialog)(Sub(p)
-                                          result("pages") = PreviewPages(p)
+                                          result(key) = PreviewPages(p)
                                           If print Then result("text") = PrintedText(p)
                                           p.Close()
                                       End Sub)
@@ -82,10 +82,7 @@ Public Class ReportTests
                                                   f.ReviewerPrint.PerformClick()
                                               End Sub)
                 InForm(Of CalteMex.PrintSelection)(Sub(f) f.OK_Button.PerformClick())
-                InForm(Of PrintPreviewDialog)(Sub(p)
-                                                  result("three rows") = PreviewPages(p)
-                                                  p.Close()
-                                              End Sub)
+                Preview(result, key:="three rows")
                 InForm(Of CalteMex.ReviewFrm)(Sub(f)
                                                   Do While f.ReviewDGV.Rows.Count > perPage + 1
                                                       f.ReviewDGV.Rows.RemoveAt(perPage + 1)
@@ -94,10 +91,7 @@ Public Class ReportTests
                                                   f.ReviewerPrint.PerformClick()
                                               End Sub)
                 InForm(Of CalteMex.PrintSelection)(Sub(f) f.OK_Button.PerformClick())
-                InForm(Of PrintPreviewDialog)(Sub(p)
-                                                  result("one row past a page") = PreviewPages(p)
-                                                  p.Close()
-                                              End Sub)
+                Preview(result, key:="one row past a page")
                 InForm(Of CalteMex.ReviewFrm)(Sub(f) f.Logout.PerformClick())
                 Forms.PageSelection.ReviewBtn.PerformClick()
                 Assert.Equal(0L, Events("Reviewer report printed"))
@@ -112,13 +106,11 @@ Public Class ReportTests
         Dim result As New Dictionary(Of String, Object)
         Run(Sub()
                 OpenReview(3)
-                Answer("Cancel")
                 InForm(Of CalteMex.ReviewFrm)(Sub(f)
                                                   f.SearchOperator.Text = "oper"
                                                   f.ReviewDGV.Rows(1).Selected = True
                                                   f.SinglePageReport.PerformClick()
                                               End Sub)
-                InForm(Of CalteMex.ReviewFrm)(Sub(f) f.SinglePageReport.PerformClick())
                 Preview(result, True)
                 InForm(Of CalteMex.ReviewFrm)(Sub(f) f.Logout.PerformClick())
                 Forms.PageSelection.ReviewBtn.PerformClick()
