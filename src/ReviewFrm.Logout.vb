@@ -1,15 +1,15 @@
 Partial Public Class ReviewFrm
     Inherits Form
 
-#Region "メニュー"
+#Region "Menu"
 
-    '終了する
+    'Log out
     Private Sub Logout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Logout.Click
-        '変数を初期化する
+        'Set the logout flags
         LogoutChild = True
         ' Set before Close so close handlers see a user-chosen logout, not a timeout.
         AutoLogoutChild = False
-        '印刷プレビュー画面を閉じる
+        'Close the review screen
         Me.Close()
     End Sub
 
