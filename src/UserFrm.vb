@@ -94,35 +94,35 @@ Public Class UserFrm
                 End If
             Next
             If i = UserTable1.Rows.Count Then
-                MsgBox("The Electronic Signature does not exist !", 48 + 0, "Invalid data")
+                MsgBox("The Electronic Signature does not exist !", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             If Not Me.UserPasswordTBox.Text = "" Then
                 If Val(MinPassLengthTBox.Text) < 8 Then
                     Me.MinPassLengthTBox.Text = "8"
-                    MsgBox("Minimum password length can not be less than 8 characters .. .", 48 + 0, "Invalid data")
+                    MsgBox("Minimum password length can not be less than 8 characters .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                     Exit Sub
                 ElseIf Val(MinPassLengthTBox.Text) >= 25 Then
                     Me.MinPassLengthTBox.Text = "25"
-                    MsgBox("Minimum password length can not be more than 25 characters .. .", 48 + 0, "Invalid data")
+                    MsgBox("Minimum password length can not be more than 25 characters .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                     Exit Sub
                 End If
                 If Len(UserPasswordTBox.Text) < Val(FixNull(UserTable1(iPointer)(UserTable1.UserMinimumCharColumn.Ordinal))) Then
-                    MsgBox("Password too small. Please change .. .", 48 + 0, "Invalid data")
+                    MsgBox("Password too small. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                     Exit Sub
                 End If
                 If Not String.Equals(UserPasswordTBox.Text, UserConfirmPasswordTBox.Text) Then
-                    MsgBox("Password confirmation failed. Please change .. .", 48 + 0, "Invalid data")
+                    MsgBox("Password confirmation failed. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                     Exit Sub
                 End If
                 If UserPasswordTBox.Text = UserNameCBox.Text Then
-                    MsgBox("Username and password can not be same. Please change .. .", 48 + 0, "Invalid data")
+                    MsgBox("Username and password can not be same. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                     Exit Sub
                 End If
                 myRegExp = CreateObject("vbscript.regexp")
                 myRegExp.Pattern = "^.*(?=.*[!@#$%^&+=]).*$"
                 If myRegExp.Test(UserPasswordTBox.Text) = False Then
-                    MsgBox("Password must contain atleast one special character", 48 + 0, "Invalid data")
+                    MsgBox("Password must contain atleast one special character", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                     Exit Sub
                 End If
                 myRegExp = Nothing
@@ -132,7 +132,7 @@ Public Class UserFrm
             End If
 
             If Me.PasswordResetHintTBox.Text = "" Then
-                MsgBox("Please enter Password reset Question" & vbCrLf & "It helps in resetting forgotten password.", 48 + 0, "Invalid data")
+                MsgBox("Please enter Password reset Question" & vbCrLf & "It helps in resetting forgotten password.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             If Me.OperatorCB.Visible And Me.ReviewerCB.Visible And Me.AdminCB.Visible Then
@@ -156,12 +156,12 @@ Public Class UserFrm
                         End If
                     Next
                     If OperatorName = UserTable1(iPointer)(UserTable1.UsrNameColumn.Ordinal) Then
-                        MsgBox("You have to login as another administrator to change the identity", 48 + 0, "Access denied")
+                        MsgBox("You have to login as another administrator to change the identity", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Access denied")
                         Exit Sub
                     ElseIf iTemp >= 1 Then
                         UserTable1(iPointer)(UserTable1.UsrAdminColumn.Ordinal) = False
                     Else
-                        MsgBox("One administrator is mendatory. Please create another administrator", 48 + 0, "Invalid operation")
+                        MsgBox("One administrator is mendatory. Please create another administrator", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid operation")
                         Exit Sub
                     End If
                 End If
@@ -222,11 +222,11 @@ Public Class UserFrm
             End If
             UserInfoTableAdapter1.Update(UserTable1)
             ForceUpdate = False
-            MsgBox("User Data saved !", 64 + 0, "Data Saved")
+            MsgBox("User Data saved !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Data Saved")
             EventsTrailTableAdapter1.Insert(OperatorName, "User data saved", Now(), "For " & Me.UserNameCBox.Text)
             Me.UserDGV.DataSource = Me.UserTable1
         Catch
-            MsgBox("Error while saving user data .. .", 16 + 0, "Critical error")
+            MsgBox("Error while saving user data .. .", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Critical error")
             EventsTrailTableAdapter1.Insert(OperatorName, "Error updating user data", Now(), "")
         End Try
     End Sub
@@ -255,44 +255,44 @@ Public Class UserFrm
             iPointer = UserTable1.Rows.Count - 1
             If Val(MinPassLengthTBox.Text) < 8 Then
                 MinPassLengthTBox.Text = "8"
-                MsgBox("Minimum password length can not be less than 8 characters .. .", 48 + 0, "Invalid data")
+                MsgBox("Minimum password length can not be less than 8 characters .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             ElseIf Val(MinPassLengthTBox.Text) >= 25 Then
                 MinPassLengthTBox.Text = "25"
-                MsgBox("Minimum password length can not be more than 25 characters .. .", 48 + 0, "Invalid data")
+                MsgBox("Minimum password length can not be more than 25 characters .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             If Len(Trim(Me.UserNameCBox.Text)) < 4 Then
-                MsgBox("User name too small. Please change .. .", 48 + 0, "Invalid data")
+                MsgBox("User name too small. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             If Len(UserPasswordTBox.Text) < Val(MinPassLengthTBox.Text) Then
-                MsgBox("Password too small. Please change .. .", 48 + 0, "Invalid data")
+                MsgBox("Password too small. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             If Not String.Equals(UserPasswordTBox.Text, UserConfirmPasswordTBox.Text) Then
-                MsgBox("Password confirmation failed. Please change .. .", 48 + 0, "Invalid data")
+                MsgBox("Password confirmation failed. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             If (UserPasswordTBox.Text) = (UserNameCBox.Text) Then
-                MsgBox("Username and password can not be same. Please change .. .", 48 + 0, "Invalid data")
+                MsgBox("Username and password can not be same. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
 
             myRegExp = CreateObject("vbscript.regexp")
             myRegExp.Pattern = "^.*(?=.*[!@#$%^&+=]).*$"
             If myRegExp.Test(UserPasswordTBox.Text) = False Then
-                MsgBox("Password must contain atleast one special character", 48 + 0, "Invalid data")
+                MsgBox("Password must contain atleast one special character", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             myRegExp = Nothing
 
             If PasswordResetHintTBox.Text = "" Then
-                MsgBox("Please enter Password reset Question" & vbCrLf & "It helps in resetting forgotten password.", 48 + 0, "Invalid data")
+                MsgBox("Please enter Password reset Question" & vbCrLf & "It helps in resetting forgotten password.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             If PasswordResetAnsTBox.Text = "" Then
-                MsgBox("Please enter Password reset Answer" & vbCrLf & "It helps in resetting forgotten password.", 48 + 0, "Invalid data")
+                MsgBox("Please enter Password reset Answer" & vbCrLf & "It helps in resetting forgotten password.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
             UserARow = UserTable1.NewUserInfoRow
@@ -342,7 +342,7 @@ Public Class UserFrm
             Me.UserNameCBox.Items.Add(UserARow(UserTable1.UsrNameColumn.Ordinal))
             Me.UserDGV.DataSource = Me.UserTable1
         Else
-            MsgBox("The Electronic Signature already exists .. .", 48 + 0, "Duplicate entry")
+            MsgBox("The Electronic Signature already exists .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Duplicate entry")
             Exit Sub
         End If
     End Sub
@@ -390,7 +390,7 @@ Public Class UserFrm
             Me.UserConfirmPasswordTBox.Text = ""
             Me.PasswordResetAnsTBox.Text = ""
         Catch
-            MsgBox("User data corrupt .. .", 16 + 0, "Critical error")
+            MsgBox("User data corrupt .. .", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Critical error")
         End Try
     End Sub
 
@@ -437,7 +437,7 @@ Public Class UserFrm
             Me.UserConfirmPasswordTBox.Text = ""
             Me.PasswordResetAnsTBox.Text = ""
         Catch
-            MsgBox("User data corrupt .. .", 16 + 0, "Critical error")
+            MsgBox("User data corrupt .. .", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Critical error")
         End Try
     End Sub
 
@@ -445,19 +445,19 @@ Public Class UserFrm
         Try
             If Val(Me.PassRenewalTimeTBox.Text) = 0 Then
                 Me.PassRenewalTimeTBox.Text = "0"
-                MsgBox("Password expiry disabled .. .", 64 + 0, "Unexpected setting")
+                MsgBox("Password expiry disabled .. .", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Unexpected setting")
                 Exit Sub
             ElseIf Val(Me.PassRenewalTimeTBox.Text) < 15 Then
                 Me.PassRenewalTimeTBox.Text = "15"
-                MsgBox("Password renewal time can not be less than 15 days .. .", 64 + 0, "Invalid data")
+                MsgBox("Password renewal time can not be less than 15 days .. .", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             ElseIf Val(Me.PassRenewalTimeTBox.Text) >= 999 Then
                 Me.PassRenewalTimeTBox.Text = "999"
-                MsgBox("Password renewal time can not be more than 999 days .. .", 64 + 0, "Invalid data")
+                MsgBox("Password renewal time can not be more than 999 days .. .", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
         Catch
-            MsgBox("An error occured .. .", 16 + 0, "Critical error")
+            MsgBox("An error occured .. .", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Critical error")
         End Try
     End Sub
 
@@ -465,15 +465,15 @@ Public Class UserFrm
         Try
             If Val(MinPassLengthTBox.Text) < 8 Then
                 Me.MinPassLengthTBox.Text = "8"
-                MsgBox("Minimum password length can not be less than 8 characters .. .", 48 + 0, "Invalid data")
+                MsgBox("Minimum password length can not be less than 8 characters .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             ElseIf Val(MinPassLengthTBox.Text) >= 25 Then
                 Me.MinPassLengthTBox.Text = "25"
-                MsgBox("Minimum password length can not be more than 25 characters .. .", 48 + 0, "Invalid data")
+                MsgBox("Minimum password length can not be more than 25 characters .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
         Catch
-            MsgBox("An error occured .. .", 16 + 0, "Critical error")
+            MsgBox("An error occured .. .", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Critical error")
         End Try
     End Sub
 
@@ -481,15 +481,15 @@ Public Class UserFrm
         Try
             If Val(Me.AutoLogoutTimeTBox.Text) < 1 Then
                 Me.AutoLogoutTimeTBox.Text = "1"
-                MsgBox("Auto logout time can not be less than 1 minutes .. .", 48 + 0, "Invalid data")
+                MsgBox("Auto logout time can not be less than 1 minutes .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             ElseIf Val(Me.AutoLogoutTimeTBox.Text) > 120 Then
                 Me.AutoLogoutTimeTBox.Text = "120"
-                MsgBox("Auto logout time can not be more than 120 minutes .. .", 48 + 0, "Invalid data")
+                MsgBox("Auto logout time can not be more than 120 minutes .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
         Catch
-            MsgBox("An error occured .. .", 16 + 0, "Critical error")
+            MsgBox("An error occured .. .", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Critical error")
         End Try
     End Sub
 
