@@ -33,7 +33,7 @@ Partial Class BackupFrm
         Me.AutoBackupTimeTB = New System.Windows.Forms.TextBox
         Me.BrowseResBtn = New System.Windows.Forms.Button
         Me.RestoreBtn = New System.Windows.Forms.Button
-        Me.RestorePathBtn = New System.Windows.Forms.TextBox
+        Me.RestorePathTBox = New System.Windows.Forms.TextBox
         Me.BrowseBakBtn = New System.Windows.Forms.Button
         Me.BackupPathTBox = New System.Windows.Forms.TextBox
         Me.Label17 = New System.Windows.Forms.Label
@@ -155,7 +155,7 @@ Partial Class BackupFrm
         Me.TableLayoutPanel1.Controls.Add(Me.AutoBackupTimeTB, 1, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.BrowseResBtn, 2, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.RestoreBtn, 3, 3)
-        Me.TableLayoutPanel1.Controls.Add(Me.RestorePathBtn, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.RestorePathTBox, 1, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.BrowseBakBtn, 2, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.BackupPathTBox, 1, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.Label17, 0, 3)
@@ -226,16 +226,16 @@ Partial Class BackupFrm
         Me.BackupToolTip.SetToolTip(Me.RestoreBtn, "Restore backup from the entered directory")
         Me.RestoreBtn.UseVisualStyleBackColor = True
         '
-        'RestorePathBtn
+        'RestorePathTBox
         '
-        Me.RestorePathBtn.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.RestorePathBtn.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RestorePathBtn.Location = New System.Drawing.Point(257, 214)
-        Me.RestorePathBtn.Margin = New System.Windows.Forms.Padding(5)
-        Me.RestorePathBtn.Name = "RestorePathBtn"
-        Me.RestorePathBtn.Size = New System.Drawing.Size(360, 27)
-        Me.RestorePathBtn.TabIndex = 4
-        Me.BackupToolTip.SetToolTip(Me.RestorePathBtn, "Enter directory from which backup is to be restored")
+        Me.RestorePathTBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RestorePathTBox.Font = New System.Drawing.Font("Book Antiqua", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RestorePathTBox.Location = New System.Drawing.Point(257, 214)
+        Me.RestorePathTBox.Margin = New System.Windows.Forms.Padding(5)
+        Me.RestorePathTBox.Name = "RestorePathTBox"
+        Me.RestorePathTBox.Size = New System.Drawing.Size(360, 27)
+        Me.RestorePathTBox.TabIndex = 4
+        Me.BackupToolTip.SetToolTip(Me.RestorePathTBox, "Enter directory from which backup is to be restored")
         '
         'BrowseBakBtn
         '
@@ -365,7 +365,7 @@ Partial Class BackupFrm
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents BackupPathTBox As System.Windows.Forms.TextBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents RestorePathBtn As System.Windows.Forms.TextBox
+    Friend WithEvents RestorePathTBox As System.Windows.Forms.TextBox
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox

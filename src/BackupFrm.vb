@@ -40,7 +40,7 @@ Public Class BackupFrm
             IdleTimer.Enabled = True
 
             'Find the most recent backup
-            For Each file In My.Computer.FileSystem.GetFiles(RestorePathBtn.Text)
+            For Each file In My.Computer.FileSystem.GetFiles(RestorePathTBox.Text)
                 If My.Computer.FileSystem.GetFileInfo(file).Extension = ".bak" Then
                     If StrComp(Mid$(My.Computer.FileSystem.GetFileInfo(file).Name, 1, 5), "Data ", CompareMethod.Text) = 0 Then
                         If StrComp(MaxValue, My.Computer.FileSystem.GetFileInfo(file).Name, CompareMethod.Text) = -1 Then
@@ -107,7 +107,7 @@ Public Class BackupFrm
         IdleTimer.Enabled = True
 
         BackupPathTBox.Text = ""
-        RestorePathBtn.Text = ""
+        RestorePathTBox.Text = ""
         Me.AutobackupPathTB.Text = strBackupPath
         Me.AutoBackupTimeTB.Text = iAutoBackupTime
         AutoLogoutChild = False
@@ -146,7 +146,7 @@ Public Class BackupFrm
         FolderBrowser1.ShowNewFolderButton = True
 
         If FolderBrowser1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            RestorePathBtn.Text = FolderBrowser1.SelectedPath
+            RestorePathTBox.Text = FolderBrowser1.SelectedPath
         End If
     End Sub
 

@@ -24,7 +24,7 @@ Public Class BackupTests
                 OpenAsAdministrator(Of CalteMex.BackupFrm)(Function(m) m.BackupBtn, Sub(f)
                                         f.BackupPathTBox.Text = Path.GetFullPath("bk")
                                         f.BackupBtn.PerformClick()
-                                        f.RestorePathBtn.Text = Path.GetFullPath("rs")
+                                        f.RestorePathTBox.Text = Path.GetFullPath("rs")
                                         f.RestoreBtn.PerformClick()
                                     End Sub)
                 Dim backup As String = Path.GetFileName(Directory.GetFiles("bk").Single())
