@@ -7,17 +7,14 @@ Partial Public Class ReviewFrm
 
     Private Sub PrintDoc1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDoc1.PrintPage
         Dim sf As New StringFormat
-        Dim Columns, totWidth, TextWidthLine As Integer
+        Dim Columns, TableTop, TextWidthLine As Integer
         Dim ReportLogo, PrintSoftLogo As Image
-        Dim testFont As Font
+        Dim PrintFont As Font
         Dim cntr As Integer
-        Dim PrintWidth, PrintHeight, xleft, ytop As Single
+        Dim ytop As Single
         Dim lineheight, TextHeight As Integer
-        Dim raster As Single
+        Dim YPos As Single
 
-        PrintWidth = e.PageBounds.Width
-        PrintHeight = e.PageBounds.Height
-        xleft = e.MarginBounds.Left
         ytop = e.MarginBounds.Top
 
         IdleTimer.Enabled = False
@@ -44,16 +41,16 @@ Partial Public Class ReviewFrm
             End If
         Next cntr
 
-        testFont = New Font("Book Antiqua", 18, FontStyle.Regular)
+        PrintFont = New Font("Book Antiqua", 18, FontStyle.Regular)
 
         ' Every vertical step uses the 18-point height, even for the smaller fonts below.
-        lineheight = testFont.GetHeight(e.Graphics)
+        lineheight = PrintFont.GetHeight(e.Graphics)
 
-        raster = ytop
+        YPos = ytop
 
         sf.Alignment = StringAlignment.Near
 
-        testFont = New Font("Book Antiqua", 12, FontStyle.Regular)
+        PrintFont = New Font("Book Antiqua", 12, FontStyle.Regular)
 
         'Print the Dalvatro logo
         On Error Resume Next
@@ -62,59 +59,59 @@ Partial Public Class ReviewFrm
         ReportLogo = Image.FromFile("PrnCoLogo.jpg")
         On Error Resume Next
         ' Subtracting half the height centres the logo vertically on the top margin.
-        e.Graphics.DrawImage(ReportLogo, New Point(e.MarginBounds.Left, raster - ReportLogo.Height / 2))
+        e.Graphics.DrawImage(ReportLogo, New Point(e.MarginBounds.Left, YPos - ReportLogo.Height / 2))
 
         'print the CalteMex logo
         On Error Resume Next
         PrintSoftLogo = Image.FromFile("PrnSoftLogo.jpg")
         On Error Resume Next
-        e.Graphics.DrawImageUnscaled(PrintSoftLogo, New Point(e.MarginBounds.Right - PrintSoftLogo.Width, raster - PrintSoftLogo.Height / 2))
+        e.Graphics.DrawImageUnscaled(PrintSoftLogo, New Point(e.MarginBounds.Right - PrintSoftLogo.Width, YPos - PrintSoftLogo.Height / 2))
         ReportLogo.Dispose()
         PrintSoftLogo.Dispose()
         On Error GoTo 0
 
-        raster += lineheight
+        YPos += lineheight
         '---------------------------------------------------------------------------------------------------------------
 
         'Print the date
         sf.Alignment = StringAlignment.Far
 
-        raster += lineheight
+        YPos += lineheight
 
-        e.Graphics.DrawString(CStr(Format(Now, "dd MMM yyyy  HH:mm:ss")), testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, raster, e.MarginBounds.Width, testFont.GetHeight(e.Graphics)), sf)
+        e.Graphics.DrawString(Format(Now, "dd MMM yyyy  HH:mm:ss"), PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, PrintFont.GetHeight(e.Graphics)), sf)
 
         '---------------------------------------------------------------------------------------------------------------
 
         'print the body title
         sf.Alignment = StringAlignment.Near
 
-        testFont = New Font("Book Antiqua", 24, FontStyle.Bold)
+        PrintFont = New Font("Book Antiqua", 24, FontStyle.Bold)
 
         ' The title shares the date's line. The date is right-aligned, so the two sit at opposite
         ' ends.
-        e.Graphics.DrawString("Data record for review", testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, raster, e.MarginBounds.Width, testFont.GetHeight(e.Graphics)), sf)
+        e.Graphics.DrawString("Data record for review", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, PrintFont.GetHeight(e.Graphics)), sf)
 
-        raster += lineheight
-        raster += lineheight
+        YPos += lineheight
+        YPos += lineheight
         '--------------------------------------------------------------------------------------------------------
 
         Dim Xline As Integer = 0
 
         ' Rule
-        testFont = New Font("Book Antiqua", 10, FontStyle.Bold)
+        PrintFont = New Font("Book Antiqua", 10, FontStyle.Bold)
 
-        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, raster, e.MarginBounds.Right, raster)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, YPos, e.MarginBounds.Right, YPos)
 
         TextHeight = lineheight
         ' This holds the y of the top rule and is used as the top of the two side borders.
-        totWidth = raster
+        TableTop = YPos
 
         sf.Alignment = StringAlignment.Center
 
         For cntr = 0 To ReviewDGV.Columns.Count - 1
             If CommonData.PrintSelect(cntr) Then
 
-                Dim TextWidth As SizeF = e.Graphics.MeasureString(ReviewDGV.Columns(cntr).HeaderText, testFont)
+                Dim TextWidth As SizeF = e.Graphics.MeasureString(ReviewDGV.Columns(cntr).HeaderText, PrintFont)
                 TextWidthLine = CInt(TextWidth.Width)
 
                 ' A header wider than one slot doubles the height of the whole header row. For
@@ -123,14 +120,14 @@ Partial Public Class ReviewFrm
                 If e.MarginBounds.Width / Columns < TextWidthLine Then TextHeight = lineheight * 2
 
                 If ReviewDGV.Columns(cntr).HeaderText = "Date Time" Then
-                    e.Graphics.DrawString(ReviewDGV.Columns(cntr).HeaderText, testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, raster, e.MarginBounds.Width * 2 / Columns, TextHeight), sf)
+                    e.Graphics.DrawString(ReviewDGV.Columns(cntr).HeaderText, PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, YPos, e.MarginBounds.Width * 2 / Columns, TextHeight), sf)
                     ' Together with the increment after the If, this moves Xline two slots,
                     ' matching the double-width rectangle.
                     Xline += 1
 
                 Else
 
-                    e.Graphics.DrawString((CommonData.FixNull(ReviewDGV.Columns(cntr).HeaderText)), testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, raster, (e.MarginBounds.Width) / Columns, TextHeight), sf)
+                    e.Graphics.DrawString(CommonData.FixNull(ReviewDGV.Columns(cntr).HeaderText), PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, YPos, (e.MarginBounds.Width) / Columns, TextHeight), sf)
 
                 End If
                 Xline += 1
@@ -139,15 +136,15 @@ Partial Public Class ReviewFrm
 
         Next cntr
 
-        raster += TextHeight
+        YPos += TextHeight
 
-        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, raster, e.MarginBounds.Right, raster)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, YPos, e.MarginBounds.Right, YPos)
 
         '------------------------------------------------------------------------------------------------------------------------------
 
         ' print Text
 
-        testFont = New Font("Book Antiqua", 10, FontStyle.Regular)
+        PrintFont = New Font("Book Antiqua", 10, FontStyle.Regular)
         sf.Alignment = StringAlignment.Center
         TextHeight = lineheight
 
@@ -168,33 +165,33 @@ Partial Public Class ReviewFrm
 
                         If ReviewDGV.Columns(Xcol).HeaderText = "Date Time" Then
 
-                            Dim TextWidth As SizeF = e.Graphics.MeasureString(CStr(Format(ReviewDGV.Item(Xcol, Ycol).Value, "dd/MM/yy HH:mm:ss")), testFont)
+                            Dim TextWidth As SizeF = e.Graphics.MeasureString(Format(ReviewDGV.Item(Xcol, Ycol).Value, "dd/MM/yy HH:mm:ss"), PrintFont)
                             TextWidthLine = CInt(TextWidth.Width)
                             If e.MarginBounds.Width * 2 / Columns < TextWidthLine Then TextHeight = lineheight * 2
 
-                            e.Graphics.DrawString(CStr(Format(ReviewDGV.Item(Xcol, Ycol).Value, "dd/MM/yy HH:mm:ss")), testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, raster, e.MarginBounds.Width * 2 / Columns, TextHeight), sf)
+                            e.Graphics.DrawString(Format(ReviewDGV.Item(Xcol, Ycol).Value, "dd/MM/yy HH:mm:ss"), PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, YPos, e.MarginBounds.Width * 2 / Columns, TextHeight), sf)
                             Xline += 1
 
                         Else
 
-                            Dim TextWidth As SizeF = e.Graphics.MeasureString((CommonData.FixNull(ReviewDGV.Item(Xcol, Ycol).Value)), testFont)
+                            Dim TextWidth As SizeF = e.Graphics.MeasureString(CommonData.FixNull(ReviewDGV.Item(Xcol, Ycol).Value), PrintFont)
                             TextWidthLine = CInt(TextWidth.Width)
                             If e.MarginBounds.Width / Columns < TextWidthLine Then TextHeight = lineheight * 2
 
-                            e.Graphics.DrawString((CommonData.FixNull(ReviewDGV.Item(Xcol, Ycol).Value)), testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, raster, (e.MarginBounds.Width) / Columns, TextHeight), sf)
+                            e.Graphics.DrawString(CommonData.FixNull(ReviewDGV.Item(Xcol, Ycol).Value), PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left + Xline * e.MarginBounds.Width / Columns, YPos, (e.MarginBounds.Width) / Columns, TextHeight), sf)
                         End If
                         Xline += 1
 
                     End If
                 Next Xcol
 
-                raster += TextHeight
+                YPos += TextHeight
 
-                e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, raster, e.MarginBounds.Right, raster)
+                e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, YPos, e.MarginBounds.Right, YPos)
 
                 ' The table stops once less than five line heights remain above the bottom margin,
                 ' leaving room for the footer lines.
-                If raster > e.MarginBounds.Bottom - lineheight * 5 Then
+                If YPos > e.MarginBounds.Bottom - lineheight * 5 Then
                     ' This advances past the row just drawn before leaving the loop, which skips
                     ' the increment below, so the next page starts on the following row.
                     ReviewIndex += 1
@@ -209,12 +206,12 @@ Partial Public Class ReviewFrm
         Next Ycol
         'Line
 
-        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, totWidth, e.MarginBounds.Left, raster)
-        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Right, totWidth, e.MarginBounds.Right, raster)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, TableTop, e.MarginBounds.Left, YPos)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Right, TableTop, e.MarginBounds.Right, YPos)
 
         ' -----------------------------------------------------------------------------------------------------------------------------------------
 
-        If raster > e.MarginBounds.Bottom - lineheight * 2 Then
+        If YPos > e.MarginBounds.Bottom - lineheight * 2 Then
             ' The footer starts two line heights above the bottom margin. If the table reached
             ' into that band, the page is cancelled instead of overprinted.
             MsgBox("Print page set is small or landscape. Please change .. .", MsgBoxStyle.Exclamation, "Printing error")
@@ -223,29 +220,29 @@ Partial Public Class ReviewFrm
             Exit Sub
         End If
         ' The footer is anchored to the bottom margin, not to where the table ended.
-        raster = e.MarginBounds.Bottom - lineheight * 2
+        YPos = e.MarginBounds.Bottom - lineheight * 2
 
         sf.Alignment = StringAlignment.Near
 
-        testFont = New Font("Book Antiqua", 12, FontStyle.Regular)
+        PrintFont = New Font("Book Antiqua", 12, FontStyle.Regular)
 
-        e.Graphics.DrawString("Report generated by : " & CommonData.OperatorFullName, testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, raster, e.MarginBounds.Width, testFont.GetHeight(e.Graphics)), sf)
+        e.Graphics.DrawString("Report generated by : " & CommonData.OperatorFullName, PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, PrintFont.GetHeight(e.Graphics)), sf)
 
         sf.Alignment = StringAlignment.Far
 
-        e.Graphics.DrawString("Analysed By : ________________", testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, raster, e.MarginBounds.Width, testFont.GetHeight(e.Graphics)), sf)
+        e.Graphics.DrawString("Analysed By : ________________", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, PrintFont.GetHeight(e.Graphics)), sf)
 
-        raster = e.MarginBounds.Bottom - lineheight
+        YPos = e.MarginBounds.Bottom - lineheight
 
         sf.Alignment = StringAlignment.Near
 
-        testFont = New Font("Book Antiqua", 12, FontStyle.Regular)
+        PrintFont = New Font("Book Antiqua", 12, FontStyle.Regular)
 
-        e.Graphics.DrawString("Location : " & CommonData.OperatorLocation, testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, raster, e.MarginBounds.Width, testFont.GetHeight(e.Graphics)), sf)
+        e.Graphics.DrawString("Location : " & CommonData.OperatorLocation, PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, PrintFont.GetHeight(e.Graphics)), sf)
 
         sf.Alignment = StringAlignment.Far
 
-        e.Graphics.DrawString("Approved by : ________________", testFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, raster, e.MarginBounds.Width, testFont.GetHeight(e.Graphics)), sf)
+        e.Graphics.DrawString("Approved by : ________________", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, YPos, e.MarginBounds.Width, PrintFont.GetHeight(e.Graphics)), sf)
 
         If ReviewIndex < ReviewDGV.Rows.Count Then
             PageIndexReview = PageIndexReview + 1
