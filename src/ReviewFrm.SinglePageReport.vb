@@ -8,20 +8,12 @@ Partial Public Class ReviewFrm
     Private Sub PrintDoc2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDoc2.PrintPage
         Dim LineSPC As Integer
         Dim CurY As Single
-        Dim LeftX As Single
-        Dim SelectedRow As DataGridViewRow
         Dim PrintFont As Font
-        Dim PrintWidth As Single
-        Dim PrintHeight As Single
         Dim StrFMT As New StringFormat()
-        Dim startX As Single
         Dim startY As Single
         Dim PageImage As Image
-        'cancel idle timer
-        PrintWidth = e.PageBounds.Width
-        PrintHeight = e.PageBounds.Height
-        LeftX = e.MarginBounds.Left
         startY = e.MarginBounds.Top
+        'cancel idle timer
         ' Turning the timer off and on again restarts the logoff countdown from zero. The setting
         ' is in minutes, so 5 becomes 300000 ms. A zero or negative setting makes the Interval
         ' setter throw.
@@ -33,7 +25,6 @@ Partial Public Class ReviewFrm
         ' With no selected row nothing is drawn. The page is still emitted, just blank.
         If Not (ReviewDGV.SelectedRows.Count > 0) Then Exit Sub
         If (ReviewDGV.SelectedRows(0).Selected = True) Then
-            SelectedRow = ReviewDGV.SelectedRows(0)
             PrintFont = New Font("Book Antiqua", 16, FontStyle.Regular)
             ' Every vertical step on the page comes from this one height, measured with the 16 pt
             ' font and cut to Integer. Section gaps are 1.5 of it and rows are 1.
