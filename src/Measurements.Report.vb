@@ -13,15 +13,12 @@ Partial Public Class Measurements
     ''' </summary>
     Private Sub PrintDoc1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDoc1.PrintPage
         Dim strFormat As New StringFormat
-        Dim fonts As Font
+        Dim PrintFont As Font
         Dim ImagePath As String
         Dim img As Image
         Dim LineHt As Integer
-        Dim YPos, LeftMargin, TopMargin As Single
+        Dim YPos, TopMargin As Single
         '
-        LeftMargin = e.PageBounds.Width
-        TopMargin = e.PageBounds.Height
-        LeftMargin = e.MarginBounds.Left
         TopMargin = e.MarginBounds.Top
         '
         ' Init the idle timer 
@@ -39,16 +36,15 @@ Partial Public Class Measurements
         End If
         '
         If DataDGV.SelectedRows(PageIndex - 1).Selected Then
-            Dim tRow As DataGridViewRow = DataDGV.SelectedRows(PageIndex - 1)
-            fonts = New Font("Book Antiqua", 16, FontStyle.Regular)
+            PrintFont = New Font("Book Antiqua", 16, FontStyle.Regular)
             ' Every vertical step on the page uses this 16 pt line height, including the 12 and 14
             ' pt rows. Changing this font shifts the whole layout.
-            LineHt = CInt(fonts.GetHeight(e.Graphics))
+            LineHt = CInt(PrintFont.GetHeight(e.Graphics))
             '
             ' print the logos & header
             YPos = TopMargin
             strFormat.Alignment = StringAlignment.Near
-            fonts = New Font("Book Antiqua", 12, FontStyle.Regular)
+            PrintFont = New Font("Book Antiqua", 12, FontStyle.Regular)
             ' A missing or unreadable logo file does not stop the page: up to the second logo,
             ' errors are skipped and execution carries on with the next line.
             On Error Resume Next
@@ -73,108 +69,108 @@ Partial Public Class Measurements
             YPos += LineHt * 2
             '
             strFormat.Alignment = StringAlignment.Near
-            fonts = New Font("Book Antiqua", 24, FontStyle.Bold)
-            e.Graphics.DrawString("Measurement Details", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 24, FontStyle.Bold)
+            e.Graphics.DrawString("Measurement Details", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             ' Only half a line is added, so the right-aligned print timestamp overlaps the lower
             ' part of the 24 pt title band instead of taking its own row.
             YPos += LineHt / 2
             strFormat.Alignment = StringAlignment.Far
-            fonts = New Font("Book Antiqua", 12, FontStyle.Regular)
-            e.Graphics.DrawString(Format(Now, "dd MMM yyyy  HH:mm:ss"), fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 12, FontStyle.Regular)
+            e.Graphics.DrawString(Format(Now, "dd MMM yyyy  HH:mm:ss"), PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             YPos += LineHt
             YPos += LineHt
             '
             strFormat.Alignment = StringAlignment.Near
-            fonts = New Font("Book Antiqua", 16, FontStyle.Regular)
-            e.Graphics.DrawString("Test Name", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 16, FontStyle.Regular)
+            e.Graphics.DrawString("Test Name", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             ' The label fills the full-width rectangle, and the value is drawn from the horizontal
             ' centre of the margin area. Long labels therefore run under their value.
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(4).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(4).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             ' A line and a half separates sections. For example, LineHt 25 gives a 37.5 step,
             ' which is why YPos is a Single.
             YPos += (LineHt * 3) / 2
             '
             strFormat.Alignment = StringAlignment.Near
-            fonts = New Font("Book Antiqua", 16, FontStyle.Bold)
-            e.Graphics.DrawString("Sample Reference", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 16, FontStyle.Bold)
+            e.Graphics.DrawString("Sample Reference", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             YPos += LineHt
             strFormat.Alignment = StringAlignment.Near
-            fonts = New Font("Book Antiqua", 14, FontStyle.Regular)
-            e.Graphics.DrawString("Sample Name", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 14, FontStyle.Regular)
+            e.Graphics.DrawString("Sample Name", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             ' Cell indexes are fixed grid column positions (1 to 15 and 17 to 19). Reordering or
             ' inserting grid columns changes what prints under each label.
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(1).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(1).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Batch No.", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(2).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Batch No.", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(2).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Job Reference", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(3).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Job Reference", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(3).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += (LineHt * 3) / 2
             '
-            fonts = New Font("Book Antiqua", 16, FontStyle.Bold)
-            e.Graphics.DrawString("Measurement Data", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 16, FontStyle.Bold)
+            e.Graphics.DrawString("Measurement Data", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             YPos += LineHt
-            fonts = New Font("Book Antiqua", 14, FontStyle.Regular)
-            e.Graphics.DrawString("Angle of Rotation", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 14, FontStyle.Regular)
+            e.Graphics.DrawString("Angle of Rotation", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             ' Only the three readings in cells 5 to 7 are trimmed. Other cell values are
             ' concatenated as they are.
-            e.Graphics.DrawString(": " & Trim(CStr(DataDGV.SelectedRows(PageIndex - 1).Cells(5).Value)), fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString(": " & Trim(CStr(DataDGV.SelectedRows(PageIndex - 1).Cells(5).Value)), PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("ISS", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & Trim(CStr(DataDGV.SelectedRows(PageIndex - 1).Cells(6).Value)), fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("ISS", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & Trim(CStr(DataDGV.SelectedRows(PageIndex - 1).Cells(6).Value)), PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("ISS (TC)", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & Trim(CStr(DataDGV.SelectedRows(PageIndex - 1).Cells(7).Value)), fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("ISS (TC)", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & Trim(CStr(DataDGV.SelectedRows(PageIndex - 1).Cells(7).Value)), PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Spec. Rotation", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(8).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Spec. Rotation", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(8).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Concentration", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(9).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Concentration", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(9).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Purity", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(10).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Purity", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(10).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Pol", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(11).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Pol", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(11).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += (LineHt * 3) / 2
             '
-            fonts = New Font("Book Antiqua", 16, FontStyle.Bold)
-            e.Graphics.DrawString("Measurement Condition", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 16, FontStyle.Bold)
+            e.Graphics.DrawString("Measurement Condition", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             YPos += LineHt
-            fonts = New Font("Book Antiqua", 14, FontStyle.Regular)
-            e.Graphics.DrawString("Temperature", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(12).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            PrintFont = New Font("Book Antiqua", 14, FontStyle.Regular)
+            e.Graphics.DrawString("Temperature", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(12).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Tube Length", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(13).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Tube Length", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(13).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Wavelength", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(14).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Wavelength", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(14).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Date of measurement", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString("Date of measurement", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             ' Cell 17 supplies both the date row and the time row, so it must hold a date-time
             ' value for both formats to apply.
-            e.Graphics.DrawString(": " & Format(DataDGV.SelectedRows(PageIndex - 1).Cells(17).Value, "dd MMM yyyy"), fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString(": " & Format(DataDGV.SelectedRows(PageIndex - 1).Cells(17).Value, "dd MMM yyyy"), PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Time", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & Format(DataDGV.SelectedRows(PageIndex - 1).Cells(17).Value, "HH:mm:ss"), fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Time", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & Format(DataDGV.SelectedRows(PageIndex - 1).Cells(17).Value, "HH:mm:ss"), PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Operator", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(18).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Operator", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(18).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += (LineHt * 3) / 2
             '
-            fonts = New Font("Book Antiqua", 16, FontStyle.Bold)
-            e.Graphics.DrawString("Instrument Details", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 16, FontStyle.Bold)
+            e.Graphics.DrawString("Instrument Details", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             YPos += LineHt
-            fonts = New Font("Book Antiqua", 14, FontStyle.Regular)
-            e.Graphics.DrawString("Instrument Tag/ID", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 14, FontStyle.Regular)
+            e.Graphics.DrawString("Instrument Tag/ID", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(15).Value, _
-                        fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+                        PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
-            e.Graphics.DrawString("Instrument Location", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
-            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(19).Value, fonts, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
+            e.Graphics.DrawString("Instrument Location", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString(": " & DataDGV.SelectedRows(PageIndex - 1).Cells(19).Value, PrintFont, Brushes.Black, CSng(e.MarginBounds.Left + (e.MarginBounds.Width / 2)), YPos, strFormat)
             YPos += LineHt
             ' print the footer
             ' test if there is enough space on the page - set page size to add two lines
@@ -190,19 +186,19 @@ Partial Public Class Measurements
             ' Print Footer section
             YPos = e.MarginBounds.Bottom - (LineHt * 2)
             strFormat.Alignment = StringAlignment.Near
-            fonts = New Font("Book Antiqua", 12, FontStyle.Regular)
+            PrintFont = New Font("Book Antiqua", 12, FontStyle.Regular)
             ' The same rectangle is used twice, with Near and then Far alignment. This puts the
             ' operator name on the left and the signature line on the right of one row.
-            e.Graphics.DrawString("Report generated by : " & OperatorFullName, fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString("Report generated by : " & OperatorFullName, PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             strFormat.Alignment = StringAlignment.Far
-            e.Graphics.DrawString("Analysed By : ________________", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString("Analysed By : ________________", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             ' The second footer row is the last line above the bottom margin.
             YPos = e.MarginBounds.Bottom - LineHt
             strFormat.Alignment = StringAlignment.Near
-            fonts = New Font("Book Antiqua", 12, FontStyle.Regular)
-            e.Graphics.DrawString("Location : " & OperatorLocation, fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            PrintFont = New Font("Book Antiqua", 12, FontStyle.Regular)
+            e.Graphics.DrawString("Location : " & OperatorLocation, PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
             strFormat.Alignment = StringAlignment.Far
-            e.Graphics.DrawString("Approved by : ________________", fonts, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(fonts.GetHeight(e.Graphics))), strFormat)
+            e.Graphics.DrawString("Approved by : ________________", PrintFont, Brushes.Black, New Rectangle(e.MarginBounds.Left, CInt(YPos), e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), strFormat)
         End If
         '
         If PageIndex < DataDGV.SelectedRows.Count Then
