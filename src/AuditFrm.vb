@@ -10,7 +10,6 @@ Partial Public Class AuditFrm
     Friend WithEvents PrintDoc1 As New System.Drawing.Printing.PrintDocument
     Friend WithEvents PageSetupDialog1 As New System.Windows.Forms.PageSetupDialog
     Friend WithEvents PrintPreviewDialog1 As New System.Windows.Forms.PrintPreviewDialog
-    Dim EventTrailDataTable1 As New DataSet2.EventsTrailDataTable
     Dim AuditIndex As Integer
     Dim PageIndex As Integer
 
@@ -117,7 +116,7 @@ Partial Public Class AuditFrm
     Private Sub PrintDoc1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDoc1.PrintPage
 
         Dim ri As Integer
-        Dim y2 As Integer
+        Dim TableTop As Integer
         Dim font_height As Integer
         Dim row_height As Integer
         Dim y As Single
@@ -127,21 +126,13 @@ Partial Public Class AuditFrm
         Dim TotNoOfColumns As Integer
         Dim col As Integer
         Dim i As Integer
-        Dim AuditWidth As Integer
+        Dim TextWidth As Integer
 
         Dim PrintFormat As New StringFormat
 
 
-        Dim hmargin As Single
         Dim vmargin As Single
 
-
-        Dim PageWidth As Single
-        Dim PageHeight As Single
-        PageWidth = e.PageBounds.Width
-        PageHeight = e.PageBounds.Height
-
-        hmargin = e.MarginBounds.Left
         vmargin = e.MarginBounds.Top
 
         ' The idle timer also restarts for each page rendered, so a long preview or print job does
@@ -164,17 +155,17 @@ Partial Public Class AuditFrm
             If DGVEvents.Columns(col).Visible Then TotNoOfColumns = TotNoOfColumns + 1
         Next
 
-        Dim fntLR As Font
-        fntLR = New Drawing.Font("Book Antiqua", 18, FontStyle.Regular)
+        Dim PrintFont As Font
+        PrintFont = New Drawing.Font("Book Antiqua", 18, FontStyle.Regular)
         ' Every row and gap is measured in the height of an 18 pt font, even though the table text
         ' is 10 pt.
-        font_height = CInt(fntLR.GetHeight(e.Graphics))
+        font_height = CInt(PrintFont.GetHeight(e.Graphics))
 
         y = vmargin
 
         PrintFormat.Alignment = StringAlignment.Near
 
-        fntLR = New Drawing.Font("Book Antiqua", 12, FontStyle.Regular)
+        PrintFont = New Drawing.Font("Book Antiqua", 12, FontStyle.Regular)
 
         ' This is for the logo and soft name
 
@@ -199,13 +190,13 @@ Partial Public Class AuditFrm
         PrintFormat.Alignment = StringAlignment.Far
 
         y = y + font_height
-        e.Graphics.DrawString(Format(Now, "dd MMM yyyy  HH:mm:ss"), fntLR, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(fntLR.GetHeight(e.Graphics))), PrintFormat)
+        e.Graphics.DrawString(Format(Now, "dd MMM yyyy  HH:mm:ss"), PrintFont, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), PrintFormat)
 
         PrintFormat.Alignment = StringAlignment.Near
-        fntLR = New Drawing.Font("Book Antiqua", 24, FontStyle.Bold)
+        PrintFont = New Drawing.Font("Book Antiqua", 24, FontStyle.Bold)
         ' The title uses the same y as the date, so they share a line: the title is at the left
         ' and the date at the right.
-        e.Graphics.DrawString("Audit Trail Report", fntLR, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(fntLR.GetHeight(e.Graphics))), PrintFormat)
+        e.Graphics.DrawString("Audit Trail Report", PrintFont, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), PrintFormat)
 
         y = y + font_height
 
@@ -215,10 +206,10 @@ Partial Public Class AuditFrm
 
         ' This is for the page fonts
 
-        fntLR = New Drawing.Font("Book Antiqua", 10, FontStyle.Bold)
+        PrintFont = New Drawing.Font("Book Antiqua", 10, FontStyle.Bold)
         PrintFormat.Alignment = StringAlignment.Center
 
-        y2 = CInt(y)
+        TableTop = CInt(y)
 
         ''print the table
 
@@ -232,23 +223,23 @@ Partial Public Class AuditFrm
 
             If DGVEvents.Columns(col).Visible Then
 
-                size = e.Graphics.MeasureString(DGVEvents.Columns(col).HeaderText, fntLR)
-                AuditWidth = CInt(size.Width)
+                size = e.Graphics.MeasureString(DGVEvents.Columns(col).HeaderText, PrintFont)
+                TextWidth = CInt(size.Width)
 
                 ' Each visible column gets an equal share of the margin width, for example 650 / 5
                 ' = 130 per column. Any text wider than its share doubles the row height so the
                 ' text can wrap.
-                If e.MarginBounds.Width / TotNoOfColumns < AuditWidth Then
+                If e.MarginBounds.Width / TotNoOfColumns < TextWidth Then
                     row_height = font_height * 2
                 End If
 
                 ' Option Compare Text makes this header match case-insensitive. Renaming the
                 ' header in the designer stops dates from getting this format.
                 If DGVEvents.Columns(col).HeaderText = "Date Time" Then
-                    e.Graphics.DrawString(DGVEvents.Columns(col).HeaderText, fntLR, Brushes.Black, New Drawing.Rectangle(CInt(e.MarginBounds.Left + ((i * e.MarginBounds.Width / TotNoOfColumns))), y, CInt(e.MarginBounds.Width / TotNoOfColumns), row_height), PrintFormat)
+                    e.Graphics.DrawString(DGVEvents.Columns(col).HeaderText, PrintFont, Brushes.Black, New Drawing.Rectangle(CInt(e.MarginBounds.Left + ((i * e.MarginBounds.Width / TotNoOfColumns))), y, CInt(e.MarginBounds.Width / TotNoOfColumns), row_height), PrintFormat)
 
                 Else
-                    e.Graphics.DrawString(CommonData.FixNull(DGVEvents.Columns(col).HeaderText), fntLR, Brushes.Black, New Drawing.Rectangle(CInt(e.MarginBounds.Left + ((i * e.MarginBounds.Width / TotNoOfColumns))), y, CInt(e.MarginBounds.Width / TotNoOfColumns), row_height), PrintFormat)
+                    e.Graphics.DrawString(CommonData.FixNull(DGVEvents.Columns(col).HeaderText), PrintFont, Brushes.Black, New Drawing.Rectangle(CInt(e.MarginBounds.Left + ((i * e.MarginBounds.Width / TotNoOfColumns))), y, CInt(e.MarginBounds.Width / TotNoOfColumns), row_height), PrintFormat)
                 End If
                 ' i counts only visible columns, so hidden columns leave no gap in the printed
                 ' table.
@@ -262,7 +253,7 @@ Partial Public Class AuditFrm
 
         e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, y, e.MarginBounds.Right, y)
 
-        fntLR = New Drawing.Font("Book Antiqua", 10, FontStyle.Regular)
+        PrintFont = New Drawing.Font("Book Antiqua", 10, FontStyle.Regular)
         PrintFormat.Alignment = StringAlignment.Center
 
         For ri = AuditIndex To DGVEvents.Rows.Count - 1
@@ -277,22 +268,22 @@ Partial Public Class AuditFrm
 
                         If DGVEvents.Columns(col).HeaderText = "Date Time" Then
 
-                            size = e.Graphics.MeasureString(Format(DGVEvents.Item(col, ri).Value, "dd/MM/yyyy, HH:mm:ss"), fntLR)
-                            AuditWidth = CInt(size.Width)
+                            size = e.Graphics.MeasureString(Format(DGVEvents.Item(col, ri).Value, "dd/MM/yyyy, HH:mm:ss"), PrintFont)
+                            TextWidth = CInt(size.Width)
 
-                            If e.MarginBounds.Width / TotNoOfColumns < AuditWidth Then
+                            If e.MarginBounds.Width / TotNoOfColumns < TextWidth Then
                                 row_height = font_height * 2
                             End If
-                            e.Graphics.DrawString(Format(DGVEvents.Item(col, ri).Value, "dd/MM/yyyy, HH:mm:ss"), fntLR, Brushes.Black, New Drawing.Rectangle(CInt(e.MarginBounds.Left + ((i * e.MarginBounds.Width / TotNoOfColumns))), y, CInt(e.MarginBounds.Width / TotNoOfColumns), row_height), PrintFormat)
+                            e.Graphics.DrawString(Format(DGVEvents.Item(col, ri).Value, "dd/MM/yyyy, HH:mm:ss"), PrintFont, Brushes.Black, New Drawing.Rectangle(CInt(e.MarginBounds.Left + ((i * e.MarginBounds.Width / TotNoOfColumns))), y, CInt(e.MarginBounds.Width / TotNoOfColumns), row_height), PrintFormat)
                         Else
 
-                            size = e.Graphics.MeasureString(CommonData.FixNull(DGVEvents.Item(col, ri).Value), fntLR)
-                            AuditWidth = CInt(size.Width)
+                            size = e.Graphics.MeasureString(CommonData.FixNull(DGVEvents.Item(col, ri).Value), PrintFont)
+                            TextWidth = CInt(size.Width)
 
-                            If e.MarginBounds.Width / TotNoOfColumns < AuditWidth Then
+                            If e.MarginBounds.Width / TotNoOfColumns < TextWidth Then
                                 row_height = font_height * 2
                             End If
-                            e.Graphics.DrawString(CommonData.FixNull(DGVEvents.Item(col, ri).Value), fntLR, Brushes.Black, New Drawing.Rectangle(CInt(e.MarginBounds.Left + ((i * e.MarginBounds.Width / TotNoOfColumns))), y, CInt(e.MarginBounds.Width / TotNoOfColumns), row_height), PrintFormat)
+                            e.Graphics.DrawString(CommonData.FixNull(DGVEvents.Item(col, ri).Value), PrintFont, Brushes.Black, New Drawing.Rectangle(CInt(e.MarginBounds.Left + ((i * e.MarginBounds.Width / TotNoOfColumns))), y, CInt(e.MarginBounds.Width / TotNoOfColumns), row_height), PrintFormat)
                         End If
 
                         i = i + 1
@@ -322,10 +313,10 @@ Partial Public Class AuditFrm
 
         Next ri
 
-        ' The side borders run from the top of the header row, saved in y2, down to the last row
-        ' line.
-        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, y2, e.MarginBounds.Left, y)
-        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Right, y2, e.MarginBounds.Right, y)
+        ' The side borders run from the top of the header row, saved in TableTop, down to the last
+        ' row line.
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Left, TableTop, e.MarginBounds.Left, y)
+        e.Graphics.DrawLine(Pens.Black, e.MarginBounds.Right, TableTop, e.MarginBounds.Right, y)
 
 
         PrintFormat.Alignment = StringAlignment.Near
@@ -341,17 +332,17 @@ Partial Public Class AuditFrm
 
         y = e.MarginBounds.Bottom - (font_height * 2)
         PrintFormat.Alignment = StringAlignment.Near
-        fntLR = New Drawing.Font("Book Antiqua", 12, FontStyle.Regular)
-        e.Graphics.DrawString("Report generated by : " & OperatorFullName, fntLR, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(fntLR.GetHeight(e.Graphics))), PrintFormat)
+        PrintFont = New Drawing.Font("Book Antiqua", 12, FontStyle.Regular)
+        e.Graphics.DrawString("Report generated by : " & OperatorFullName, PrintFont, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), PrintFormat)
         PrintFormat.Alignment = StringAlignment.Far
-        e.Graphics.DrawString("Checked By : ________________", fntLR, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(fntLR.GetHeight(e.Graphics))), PrintFormat)
+        e.Graphics.DrawString("Checked By : ________________", PrintFont, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), PrintFormat)
 
         y = e.MarginBounds.Bottom - font_height
         PrintFormat.Alignment = StringAlignment.Near
-        fntLR = New Drawing.Font("Book Antiqua", 12, FontStyle.Regular)
-        e.Graphics.DrawString("Location : " & OperatorLocation, fntLR, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(fntLR.GetHeight(e.Graphics))), PrintFormat)
+        PrintFont = New Drawing.Font("Book Antiqua", 12, FontStyle.Regular)
+        e.Graphics.DrawString("Location : " & OperatorLocation, PrintFont, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), PrintFormat)
         PrintFormat.Alignment = StringAlignment.Far
-        e.Graphics.DrawString("Approved by : ________________", fntLR, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(fntLR.GetHeight(e.Graphics))), PrintFormat)
+        e.Graphics.DrawString("Approved by : ________________", PrintFont, Brushes.Black, New Drawing.Rectangle(e.MarginBounds.Left, y, e.MarginBounds.Width, CInt(PrintFont.GetHeight(e.Graphics))), PrintFormat)
 
         ' AuditIndex is the next grid row to consider, and it persists between PrintPage calls so
         ' each page resumes where the last one stopped. It resets to 0 after the last page, so the
