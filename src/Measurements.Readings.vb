@@ -38,7 +38,7 @@ Partial Public Class Measurements
 
             ' AP- models send fixed-order comma fields. Every other model is parsed by "Label="
             ' keys found anywhere in the message.
-            If InStr(CommonData.InstrumentModel, "AP-", CompareMethod.Text) <> 0 Then 'C03
+            If InStr(CommonData.InstrumentModel, "AP-", CompareMethod.Text) <> 0 Then
 
 
                 StartPosition = InStr(1, RawDataRead, ",", CompareMethod.Text)
@@ -72,9 +72,6 @@ Partial Public Class Measurements
                 ' Skips the first field and moves to the second comma. The position found above is
                 ' the starting point for this search.
                 StartPosition = InStr(StartPosition + 1, RawDataRead, ",", CompareMethod.Text)
-
-                If StartPosition = 15 Then
-                End If
 
                 StartPosition = StartPosition + 1
                 EndPosition = InStr(StartPosition, RawDataRead, ",", CompareMethod.Text)
@@ -126,7 +123,7 @@ Partial Public Class Measurements
 
                 StartPosition = EndPosition + 1 '12   -0.00°
                 EndPosition = InStr(StartPosition, RawDataRead, ",", CompareMethod.Text)
-                SelSpecRot.Tag = Mid(RawDataRead, StartPosition, EndPosition - StartPosition) & "°" 'C03
+                SelSpecRot.Tag = Mid(RawDataRead, StartPosition, EndPosition - StartPosition) & "°"
 
                 StartPosition = EndPosition + 1 '13  Rs=-000.00°, 
                 EndPosition = InStr(StartPosition, RawDataRead, "=", CompareMethod.Text)
@@ -247,11 +244,11 @@ Partial Public Class Measurements
                 ' "TubeLg[mm]=" and "Wavelength[nm]=".
                 StartPosition = StartPosition + 6 'A.R., CONC.
                 EndPosition = InStr(StartPosition, RawDataRead, ",", CompareMethod.Text) 'A.R., CONC.,
-                Dim tmp As Short
+                Dim BracketPosition As Short
                 ' The scale name ends at "[" when that comes before the comma. For example
                 ' "Scale=ISS[x]," gives "ISS", which the comparisons below require.
-                tmp = InStr(StartPosition, RawDataRead, "[", CompareMethod.Text)
-                If tmp <> 0 And tmp < EndPosition Then EndPosition = tmp
+                BracketPosition = InStr(StartPosition, RawDataRead, "[", CompareMethod.Text)
+                If BracketPosition <> 0 And BracketPosition < EndPosition Then EndPosition = BracketPosition
                 If EndPosition <> 0 Then ScaleUsedString = Mid(RawDataRead, StartPosition, EndPosition - StartPosition) Else ScaleUsedString = ""
 
                 StartPosition = InStr(1, RawDataRead, "Result=", CompareMethod.Text)
@@ -269,8 +266,8 @@ Partial Public Class Measurements
                 StartPosition = InStr(1, RawDataRead, "Scale2=", CompareMethod.Text)
                 StartPosition = StartPosition + 7 'A.R., 
                 EndPosition = InStr(StartPosition, RawDataRead, ",", CompareMethod.Text) 'A.R.,
-                tmp = InStr(StartPosition, RawDataRead, "[", CompareMethod.Text)
-                If tmp <> 0 And tmp < EndPosition Then EndPosition = tmp
+                BracketPosition = InStr(StartPosition, RawDataRead, "[", CompareMethod.Text)
+                If BracketPosition <> 0 And BracketPosition < EndPosition Then EndPosition = BracketPosition
                 If EndPosition <> 0 Then Scale2String = Mid(RawDataRead, StartPosition, EndPosition - StartPosition) Else Scale2String = ""
 
                 StartPosition = InStr(1, RawDataRead, "Result2=", CompareMethod.Text)
