@@ -1,7 +1,6 @@
 Option Compare Text
 Imports System.IO.Ports
 Partial Public Class InstrumentFrm
-    Private UserInfoTableAdapter1 As New DataSet2TableAdapters.UserInfoTableAdapter
     Private EventsTrailTableAdapter1 As New DataSet2TableAdapters.EventsTrailTableAdapter
     Private ProductSettingsTableAdapter1 As New DataSet2TableAdapters.ProductSettingsTableAdapter
     Private TableProd1 As New DataSet2.ProductSettingsDataTable
@@ -252,8 +251,6 @@ Partial Public Class InstrumentFrm
     Private Sub AddInstruBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddInstruBtn.Click
         Dim dr As DataSet2.ProductSettingsRow
         Dim i As Short
-        Dim Changes As Boolean = False
-        Dim m As Integer
 
         IdleTimer.Enabled = False
         IdleTimer.Interval = CommonData.iLogOffTime * 60 * 1000
@@ -273,7 +270,6 @@ Partial Public Class InstrumentFrm
 
         'Add record only if there is no same record with the same instrument tag
         If (i = TableProd1.Rows.Count) Then
-            Changes = True
             dr = TableProd1.NewProductSettingsRow
             i = TableProd1.Rows.Count - 1
             'New record to be added
