@@ -5,7 +5,6 @@ Public NotInheritable Class PolariSplash
 
     Dim TimerCounter As Integer
     Dim LoginRetry As Byte
-    Dim CommonMessage As String
     Dim UserInfoTableAdapter1 As New CalteMex.DataSet2TableAdapters.UserInfoTableAdapter
     Dim SettingsTableAdapter1 As New CalteMex.DataSet2TableAdapters.SettingsTableAdapter
     Dim EventsTrailTableAdapter1 As New CalteMex.DataSet2TableAdapters.EventsTrailTableAdapter
@@ -135,19 +134,15 @@ Public NotInheritable Class PolariSplash
                         TableUserInfo.Rows(LoginSearchIndex).Item(TableUserInfo.UsrFailedlAtemptsColumn.Ordinal) = 0
                         If TableUserInfo.Item(LoginSearchIndex).Item(TableUserInfo.UsrAdminColumn.Ordinal) = True Then
                             MsgBox("Administrator " & OperatorName & " Logged in", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Login successful")
-                            CommonMessage = OperatorFullName & " From " & OperatorLocation & " logged in as Administrator"
                             EventsTrailTableAdapter1.Insert(UsernameEntry.Text, "Logged as Administrator", Now, "")
                         ElseIf TableUserInfo.Rows(LoginSearchIndex).Item(TableUserInfo.UsrReviewerColumn.Ordinal) = True Then
                             MsgBox("Reviewer " & OperatorName & " Logged in", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Login successful")
-                            CommonMessage = OperatorFullName & " From " & OperatorLocation & " logged in as Reviewer"
                             EventsTrailTableAdapter1.Insert(UsernameEntry.Text, "Logged as Reviewer", Now, "")
                         ElseIf TableUserInfo.Rows(LoginSearchIndex).Item(TableUserInfo.UsrOperatorColumn.Ordinal) = True Then
                             MsgBox("Operator " & OperatorName & " Logged in", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Login successful")
-                            CommonMessage = OperatorFullName & " From " & OperatorLocation & " logged in as operator"
                             EventsTrailTableAdapter1.Insert(UsernameEntry.Text, "Logged as Operator", Now, "")
                         Else
                             MsgBox(OperatorName & " Logged with no rights", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Login successful")
-                            CommonMessage = OperatorFullName & " From " & OperatorLocation & " logged with no rights"
                             EventsTrailTableAdapter1.Insert(UsernameEntry.Text, "Logged with no rights", Now, "")
                         End If
                         UserOperator = False
