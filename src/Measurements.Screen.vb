@@ -12,7 +12,6 @@ Partial Public Class Measurements
     ''' </summary>
     Private Sub SelISSTC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelISSTC.CheckedChanged
         'RESET LOGOFF TIME        
-        'RESET LOGOFF TIME        
         IdleTimer.Enabled = False
         ' Disabling and then re-enabling restarts the countdown from the full period, so any use
         ' of this control postpones the automatic logout.
@@ -44,7 +43,6 @@ Partial Public Class Measurements
     End Sub
 
     Private Sub SelAOR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelAOR.CheckedChanged
-        'RESET LOGOFF TIME        
         'RESET LOGOFF TIME        
         IdleTimer.Enabled = False
         IdleTimer.Interval = CommonData.iLogOffTime * 60000
@@ -414,7 +412,6 @@ Partial Public Class Measurements
 
     Private Sub SelISS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelISS.CheckedChanged
         'RESET LOGOFF TIME        
-        'RESET LOGOFF TIME
         IdleTimer.Enabled = False
         IdleTimer.Interval = CommonData.iLogOffTime * 60000
         IdleTimer.Enabled = True
@@ -443,7 +440,6 @@ Partial Public Class Measurements
     End Sub
 
     Private Sub SelectInstrument_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectInstrument.SelectedIndexChanged
-        'RESET LOGOFF TIME        
         'RESET LOGOFF TIME        
         IdleTimer.Enabled = False
         IdleTimer.Interval = CommonData.iLogOffTime * 60000

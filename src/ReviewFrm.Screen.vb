@@ -452,11 +452,6 @@ Partial Public Class ReviewFrm
         PrintSelect(17) = True
         PrintSelect(18) = True
         PrintSelect(19) = False
-        PrintSelect(19) = False
-        PrintSelect(19) = False
-        PrintSelect(19) = False
-        PrintSelect(19) = False
-        PrintSelect(19) = False
 
         PrintSelection.ShowDialog()
 

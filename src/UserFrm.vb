@@ -274,7 +274,7 @@ Public Class UserFrm
                 MsgBox("Password confirmation failed. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
-            If (UserPasswordTBox.Text) = (UserNameCBox.Text) Then
+            If UserPasswordTBox.Text = UserNameCBox.Text Then
                 MsgBox("Username and password can not be same. Please change .. .", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid data")
                 Exit Sub
             End If
