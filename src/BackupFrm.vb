@@ -32,7 +32,7 @@ Public Class BackupFrm
         Dim file As String 'To store the file name
         Dim MaxValue As String = ""
         Dim FileName As String = ""
-        Dim Rename As String
+        Dim OldFileName As String
 
         Try
             IdleTimer.Enabled = False ' Reset the Idle timer
@@ -53,8 +53,8 @@ Public Class BackupFrm
 
             ' Keeps the live database under a seconds-stamped .old name so it can be put back if
             ' the copy fails.
-            Rename = "Data" & Format(Now, " yyMMdd hhmmss") & ".old"
-            My.Computer.FileSystem.RenameFile("Data.mdb", Rename)
+            OldFileName = "Data" & Format(Now, " yyMMdd hhmmss") & ".old"
+            My.Computer.FileSystem.RenameFile("Data.mdb", OldFileName)
 
             'Copy the most recent file to the database
             My.Computer.FileSystem.CopyFile(FileName, "Data.mdb")
@@ -63,7 +63,7 @@ Public Class BackupFrm
             If My.Computer.FileSystem.FileExists("Data.mdb") Then
             Else
                 'Rename to original so as not to change file
-                My.Computer.FileSystem.RenameFile(Rename, "Data.mdb")
+                My.Computer.FileSystem.RenameFile(OldFileName, "Data.mdb")
                 MsgBox("Restore utility failed !!", MsgBoxStyle.Critical, "Restore Failed")
                 EventsTrailTableAdapter1.Insert(OperatorName, "Data restore failed", Now, "")
                 Exit Sub
@@ -73,11 +73,11 @@ Public Class BackupFrm
             EventsTrailTableAdapter1.Insert(OperatorName, "Data restored", Now, "")
 
         Catch ex As Exception
-            ' Rename is unset if the failure came before the rename; Data.mdb then still exists
-            ' and only the failure message is shown.
+            ' OldFileName is unset if the failure came before the rename; Data.mdb then still
+            ' exists and only the failure message is shown.
             Try
                 If My.Computer.FileSystem.FileExists("Data.mdb") = False Then
-                    My.Computer.FileSystem.CopyFile(Rename, "Data.mdb")
+                    My.Computer.FileSystem.CopyFile(OldFileName, "Data.mdb")
                     MsgBox("File does not exist, Restore failed !!", MsgBoxStyle.Information, "Data restore failed")
                     EventsTrailTableAdapter1.Insert(OperatorName, "Data restore failed", Now, "")
 

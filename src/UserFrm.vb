@@ -77,7 +77,7 @@ Public Class UserFrm
     Private Sub UserSaveBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim i As Integer
         Dim iPointer As Integer
-        Dim iTemp As Integer
+        Dim iOtherAdmins As Integer
         Dim myRegExp As Object
         Try
             Me.IdleTimer.Enabled = False
@@ -149,16 +149,16 @@ Public Class UserFrm
                 If Me.AdminCB.Checked = True Then
                     UserTable1(iPointer)(UserTable1.UsrAdminColumn.Ordinal) = True
                 Else
-                    iTemp = 0
+                    iOtherAdmins = 0
                     For i = 0 To UserTable1.Rows.Count - 1
                         If i <> iPointer AndAlso FixDBNullBoo(UserTable1(i)(UserTable1.UsrAdminColumn.Ordinal)) = True Then
-                            iTemp = iTemp + 1
+                            iOtherAdmins = iOtherAdmins + 1
                         End If
                     Next
                     If OperatorName = UserTable1(iPointer)(UserTable1.UsrNameColumn.Ordinal) Then
                         MsgBox("You have to login as another administrator to change the identity", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Access denied")
                         Exit Sub
-                    ElseIf iTemp >= 1 Then
+                    ElseIf iOtherAdmins >= 1 Then
                         UserTable1(iPointer)(UserTable1.UsrAdminColumn.Ordinal) = False
                     Else
                         MsgBox("One administrator is mendatory. Please create another administrator", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Invalid operation")
